@@ -72,12 +72,6 @@ Partial Class F0100213
     ''' by it before it is set throws DivideByZeroException.
     ''' </summary>
     Dim cEN As Decimal
-    Dim mpmM() As Decimal 'МПМ в місяцях
-    ''' <summary>
-    ''' flg starts False on each new instance of the form. Its value carries from one event to the
-    ''' next only while this instance lives.
-    ''' </summary>
-    Dim flg As Boolean
 
     ''' <summary>
     ''' MPZk is a separate array from MPZ, and filling one leaves the other Nothing. It keeps the

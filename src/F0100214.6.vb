@@ -272,7 +272,7 @@ Partial Public Class F0100214
         ' The default of 1 closes an unchanged form without asking. Answer 2 saves first; any
         ' other answer leaves the form open.
         Dim OtvetBox As Integer = 1
-        If FieldChanged Then OtvetBox = mBox("Документ було змінено. Зберегти зміни?", mBoxIco.Quest, 2, "Відміна", "Ні", "Так", "", mBoxTyp.Quest, 160)
+        If FieldChanged Then OtvetBox = mBox("Документ було змінено. Зберегти зміни?", 3, 2, "Відміна", "Ні", "Так", "", mBoxTyp.Quest, 160)
         If OtvetBox = 2 Then  'Save
             FieldSave(False)
             Me.Dispose()

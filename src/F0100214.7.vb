@@ -16,7 +16,7 @@ Partial Public Class F0100214
         UDpd = GUIDzv
         ' The new key keeps the first 18 characters of the old key and appends CN as two digits,
         ' so CN = 5 gives a key ending in "05".
-        GUIDzv = Left(GUIDzv, 18) & CN.ToString("00")
+        GUIDzv = Strings.Left(GUIDzv, 18) & CN.ToString("00")
         ' Scans numbered 01 to 10 are renamed from the old key to the new one. Each extension has
         ' its own Try, so a missing file does not stop the other renames.
         For NЗ = 1 To 10
@@ -185,7 +185,7 @@ Partial Public Class F0100214
             ' matching file remains, so each pass must take the matched file out of the output
             ' folder.
             Do While Dir(folderName & "\*" & TN & "F13601*" & CN.ToString.PadLeft(7, "0"c) & "*" & ".xml", vbNormal) <> ""
-                PrnZvit(Left(Dir(folderName & "\*" & TN & "F13601*" & CN.ToString.PadLeft(7, "0"c) & "*" & ".xml", vbNormal), 43), Mid(Dir(folderName & "\*" & TN & "F13601*" & CN.ToString.PadLeft(7, "0"c) & "*" & ".xml", vbNormal), 15, 8))
+                PrnZvit(Strings.Left(Dir(folderName & "\*" & TN & "F13601*" & CN.ToString.PadLeft(7, "0"c) & "*" & ".xml", vbNormal), 43), Mid(Dir(folderName & "\*" & TN & "F13601*" & CN.ToString.PadLeft(7, "0"c) & "*" & ".xml", vbNormal), 15, 8))
             Loop
         End If
     End Sub
