@@ -38,6 +38,9 @@ Partial Class Dialog1
         '
         'RTextBox1
         '
+        Me.RTextBox1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.RTextBox1.BackColor = System.Drawing.SystemColors.Control
         Me.RTextBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.RTextBox1.Location = New System.Drawing.Point(68, 10)
@@ -48,6 +51,7 @@ Partial Class Dialog1
         '
         'bt0
         '
+        Me.bt0.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.bt0.Location = New System.Drawing.Point(311, 88)
         Me.bt0.Name = "bt0"
         Me.bt0.Size = New System.Drawing.Size(95, 27)
@@ -55,6 +59,7 @@ Partial Class Dialog1
         '
         'bt1
         '
+        Me.bt1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.bt1.Location = New System.Drawing.Point(210, 88)
         Me.bt1.Name = "bt1"
         Me.bt1.Size = New System.Drawing.Size(95, 27)
@@ -62,6 +67,7 @@ Partial Class Dialog1
         '
         'bt2
         '
+        Me.bt2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.bt2.Location = New System.Drawing.Point(109, 88)
         Me.bt2.Name = "bt2"
         Me.bt2.Size = New System.Drawing.Size(95, 27)
@@ -69,6 +75,7 @@ Partial Class Dialog1
         '
         'bt3
         '
+        Me.bt3.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.bt3.Location = New System.Drawing.Point(8, 88)
         Me.bt3.Name = "bt3"
         Me.bt3.Size = New System.Drawing.Size(95, 27)

@@ -531,8 +531,31 @@ Module Module1
 
         Return OutS
     End Function
+    ''' <summary>
+    ''' Penalty on the amount S: for each day from the day after yMdT up to today, 100 % a year of
+    ''' the NBU discount rate in force on that day (D_NBU in GZBase), over 365 days, rounded to 2
+    ''' decimals. 0 when S is not positive or the date is not past.
+    ''' </summary>
     Public Function Penia(ByVal yMdT As Date, ByVal S As Decimal) As Decimal
         '! Пеня
+        Dim dFrom As New List(Of Date), stavka As New List(Of Decimal), sumSt As Decimal = 0, r As Integer = -1
+        If S <= 0 Then Return 0
+        Dim comP As New OleDb.OleDbCommand("SELECT D_FROM, STAVKA FROM D_NBU WHERE D_FROM<=? ORDER BY D_FROM;", dbSpr)
+        comP.Parameters.AddWithValue("@D_FROM", Today.ToString("yyyy-MM-dd"))
+        Dim rdP As OleDb.OleDbDataReader = comP.ExecuteReader
+        While rdP.Read()
+            dFrom.Add(Date.ParseExact(rdP.Item("D_FROM").ToString, "yyyy-MM-dd", Nothing))
+            stavka.Add(num(rdP.Item("STAVKA").ToString, 2))
+        End While
+        rdP.Close()
+        ' sumSt adds up the rate of each day; r follows the last change on or before that day.
+        For d As Integer = 1 To (Today - yMdT.Date).Days
+            While r + 1 < dFrom.Count AndAlso dFrom(r + 1) <= yMdT.Date.AddDays(d)
+                r += 1
+            End While
+            If r >= 0 Then sumSt += stavka(r)
+        Next
+        Return Math.Round(S * sumSt / 100 / 365, 2, MidpointRounding.AwayFromZero)
     End Function
     ''' <summary>
     ''' Doubles single quotes for use inside an SQL string literal, e.g. it's becomes it''s.
