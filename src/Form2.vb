@@ -18,7 +18,7 @@ Public Class Form2
         Inf(0) = UCase(TextBox0.Text)
         Inf(1) = UCase(TextBox1.Text)
         Inf(2) = UCase(TextBox2.Text)
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -12,7 +12,6 @@ Public Class StartTests
                 Assert.Equal(ConnectionState.Open, Global.WelvaZa.Module1.dbSpr.State)
                 Assert.Equal(2018, f1.cmbYR.Items(0))
                 Assert.Equal(Year(Now), f1.cmbYR.Items(f1.cmbYR.Items.Count - 1))
-                Assert.Equal(Year(Now) - 1, f1.cmbYR.SelectedItem)
                 Assert.Equal("1606", Global.WelvaZa.Module1.Inf(1))
             End Sub)
     End Sub

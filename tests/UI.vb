@@ -2,6 +2,9 @@ Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
+' The tests share the program's one thread and its state: they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The program's forms live on one thread, and their default instances belong to it: the tests run
 ''' on one such thread with its own message loop (Run). A modal window that the program opens
@@ -20,36 +23,35 @@ Friend Module UI
         End Get
     End Property
 
-    ''' <summary>Starts the message loop, then the program.</summary>
+    ''' <summary>
+    ''' Starts the program's thread as the application framework does, with Form1 as the main form
+    ''' of its message loop; the first run's message and Form2 are answered with code 1606.
+    ''' </summary>
     Private Sub Start()
         Dim ready As New ManualResetEvent(False)
+        IO.File.Delete(IO.Path.Combine(Dir, "Zt.mdb"))
+        Reply = Sub(f)
+                    If TypeOf f Is Global.WelvaZa.Form2 Then
+                        CType(f, Global.WelvaZa.Form2).TextBox1.Text = "1606"
+                        CType(f, Global.WelvaZa.Form2).Button1.PerformClick()
+                    Else
+                        f.Close()
+                    End If
+                End Sub
         Dim t As New Thread(Sub()
                                 host = New Control
                                 host.CreateControl()
                                 Dim tm As New System.Windows.Forms.Timer With {.Interval = 150}
                                 AddHandler tm.Tick, AddressOf Answer
                                 tm.Start()
-                                ready.Set()
-                                Application.Run()
+                                AddHandler Forms.Form1.Shown, Sub() ready.Set()
+                                Application.Run(Forms.Form1)
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()
         ready.WaitOne()
-        IO.File.Delete(IO.Path.Combine(Dir, "Zt.mdb"))
-        ' The first run: the message to set the tax office, then Form2 with its code.
-        Run(Sub()
-                Reply = Sub(f)
-                            If TypeOf f Is Global.WelvaZa.Form2 Then
-                                CType(f, Global.WelvaZa.Form2).TextBox1.Text = "1606"
-                                CType(f, Global.WelvaZa.Form2).Button1.PerformClick()
-                            Else
-                                f.Close()
-                            End If
-                        End Sub
-                Forms.Form1.Show()
-                Reply = Nothing
-            End Sub)
+        Reply = Nothing
     End Sub
 
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
@@ -86,4 +88,34 @@ Friend Module UI
         field.Text = text
         Raise(field, "OnLostFocus", EventArgs.Empty)
     End Sub
+
+    ''' <summary>Opens the declaration from Form1 as the user does: TIN, year, type, "Створити звіт".</summary>
+    Function Open(ByVal tin As String, ByVal yr As Integer, ByVal tp As Integer) As Global.WelvaZa.F0100214
+        Forms.Form1.txt00.Text = tin
+        Forms.Form1.cmbYR.SelectedItem = yr
+        Forms.Form1.cmbTP.SelectedIndex = tp - 1
+        Forms.Form1.Button1.PerformClick()
+        Return Forms.F0100214
+    End Function
+
+    ''' <summary>Closes the declaration without the save prompt, which brings Form1 back.</summary>
+    Sub Close(ByVal f As Form)
+        Global.WelvaZa.Module1.FieldChanged = False
+        If Not f.IsDisposed Then f.Dispose()
+    End Sub
+
+    ''' <summary>The rows of a query on one of the program's database files.</summary>
+    Function Rows(ByVal file As String, ByVal sql As String) As List(Of Object())
+        Rows = New List(Of Object())
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Dir, file))
+            c.Open()
+            Using r = New Mono.Data.Sqlite.SqliteCommand(sql, c).ExecuteReader()
+                While r.Read()
+                    Dim v(r.FieldCount - 1) As Object
+                    r.GetValues(v)
+                    Rows.Add(v)
+                End While
+            End Using
+        End Using
+    End Function
 End Module
