@@ -21,6 +21,14 @@ Public Class Form2
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' Disposed only once closed, so that the forms its modal loop disabled are enabled again (under
+    ''' Mono they are not when it is disposed inside the loop), and the next call makes it afresh.
+    ''' </summary>
+    Private Sub Form2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Me.Dispose()
+    End Sub
+
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Order matters: setting TextBox1 fires the lookup, which overwrites TextBox0 and
         ' TextBox2, so the saved name is restored afterwards.

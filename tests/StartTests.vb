@@ -15,4 +15,27 @@ Public Class StartTests
                 Assert.Equal("1606", Global.WelvaZa.Module1.Inf(1))
             End Sub)
     End Sub
+
+    ''' <summary>The program in its own process: Esc on Form1 (its cancel button "E") ends it.</summary>
+    <Fact>
+    Public Sub EscapeOnForm1QuitsTheProgram()
+        Dim xdotool = Function(args As String) As String()
+                          Dim p = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                          Return p.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+                      End Function
+        Dim before = xdotool("search --name WelvaZa")
+        Dim program = Process.Start(New ProcessStartInfo("mono", "WelvaZa.exe") With {.WorkingDirectory = Dir, .UseShellExecute = False})
+        Dim window As String = Nothing
+        For i As Integer = 1 To 150
+            window = xdotool("search --onlyvisible --name WelvaZa").Except(before).FirstOrDefault()
+            If window IsNot Nothing Then Exit For
+            Threading.Thread.Sleep(200)
+        Next
+        Assert.NotNull(window)
+        Assert.False(program.HasExited)
+        xdotool("windowfocus --sync " & window)
+        xdotool("key Escape")
+        Assert.True(program.WaitForExit(20000))
+        Assert.Equal(0, program.ExitCode)
+    End Sub
 End Class

@@ -15,6 +15,7 @@ Friend Module UI
     Private host As Control
     Public Reply As Action(Of Form)
     Public ReadOnly Seen As New List(Of String)
+    Private ReadOnly closed As New List(Of Form)
     Public ReadOnly Dir As String = Application.StartupPath
 
     Public ReadOnly Property Forms As Global.WelvaZa.My.MyProject.MyForms
@@ -29,6 +30,13 @@ Friend Module UI
     ''' </summary>
     Private Sub Start()
         Dim ready As New ManualResetEvent(False)
+        ' At the end, before GDI+ stops, the forms are hidden, so that the runtime stops the thread
+        ' while it is idle, and the message boxes closed here are disposed: Mono leaves them to the
+        ' finalizer, which would need GDI+.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() host.Invoke(New MethodInvoker(Sub()
+                                                                                              Array.ForEach(Application.OpenForms.Cast(Of Form).ToArray(), Sub(f) f.Hide())
+                                                                                              closed.ForEach(Sub(f) f.Dispose())
+                                                                                          End Sub))
         IO.File.Delete(IO.Path.Combine(Dir, "Zt.mdb"))
         Reply = Sub(f)
                     If TypeOf f Is Global.WelvaZa.Form2 Then
@@ -36,6 +44,7 @@ Friend Module UI
                         CType(f, Global.WelvaZa.Form2).Button1.PerformClick()
                     Else
                         f.Close()
+                        closed.Add(f)
                     End If
                 End Sub
         Dim t As New Thread(Sub()
@@ -58,7 +67,12 @@ Friend Module UI
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             If f.Modal AndAlso f.Visible Then
                 Seen.Add(f.GetType().Name & ": " & If(TypeOf f Is Global.WelvaZa.Dialog1, CType(f, Global.WelvaZa.Dialog1).RTextBox1.Text, f.Text))
-                If Reply Is Nothing Then f.Close() Else Reply(f)
+                If Reply IsNot Nothing Then
+                    Reply(f)
+                Else
+                    f.Close()
+                    closed.Add(f)
+                End If
             End If
         Next
     End Sub
