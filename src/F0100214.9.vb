@@ -58,26 +58,7 @@ Partial Public Class F0100214
         Dim nDoc As Integer = 0
         ffNames = ffNames & IIf(ffNames <> "", vbCrLf, "") & FileN(0, 2) & ".xml"
         If FileN(0, 0) Then
-            ' The windows-1251 writer must match the encoding named in the XML declaration.
-            Dim sw As New System.IO.StreamWriter(S & "\" & FileN(0, 2) & ".xml", False, System.Text.Encoding.GetEncoding(1251))
-            sw.WriteLine("<?xml version=""1.0"" encoding=""windows-1251""?>")
-            sw.WriteLine("<DECLAR xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xsi:noNamespaceSchemaLocation=""" + cDoc & FileN(0, 1) & cDocVer & ".xsd"">")
-            sw.WriteLine(" <DECLARHEAD>")
-            sw.WriteLine("  <TIN>" & TN & "</TIN>")
-            sw.WriteLine("  <C_DOC>" & cDoc & "</C_DOC>")
-            sw.WriteLine("  <C_DOC_SUB>" & FileN(0, 1) & "</C_DOC_SUB>")
-            sw.WriteLine("  <C_DOC_VER>" & CDec(cDocVer) & "</C_DOC_VER>")
-            sw.WriteLine("  <C_DOC_TYPE>0</C_DOC_TYPE>")
-            sw.WriteLine("  <C_DOC_CNT>" & CN & "</C_DOC_CNT>")
-            ' The number in Inf(1) is split at its last two digits, so 2650 gives C_REG 26 and
-            ' C_RAJ 50. C_STI_ORIG gets the whole number.
-            sw.WriteLine("  <C_REG>" & num(Inf(1), 0) \ 100 & "</C_REG>")
-            sw.WriteLine("  <C_RAJ>" & num(Inf(1), 0) Mod 100 & "</C_RAJ>")
-            sw.WriteLine("  <PERIOD_MONTH>" & nMonth & "</PERIOD_MONTH>")
-            sw.WriteLine("  <PERIOD_TYPE>" & nType & "</PERIOD_TYPE>")
-            sw.WriteLine("  <PERIOD_YEAR>" & YR & "</PERIOD_YEAR>")
-            sw.WriteLine("  <C_STI_ORIG>" & num(Inf(1), 0) & "</C_STI_ORIG>")
-            sw.WriteLine("  <C_DOC_STAN>" & nST & "</C_DOC_STAN>")
+            Dim sw As StreamWriter = NewFile(S, FileN(0, 2), cDoc, FileN(0, 1), cDocVer, CN, nST, nMonth, nType)
             ' LINKED_DOCS lists the annexes and scans only when at least one of annexes 1 to 5 is
             ' flagged. NUM runs 1, 2, 3 and so on, annexes first and scans after.
             If FileN(1, 0) Or FileN(2, 0) Or FileN(3, 0) Or FileN(4, 0) Or FileN(5, 0) Then
@@ -103,10 +84,7 @@ Partial Public Class F0100214
             Else
                 sw.WriteLine(to_nil("LINKED_DOCS", ""))
             End If
-            sw.WriteLine("  <D_FILL>" & FDate & "</D_FILL>")
-            sw.WriteLine("  <SOFTWARE>" & frmName & "</SOFTWARE>")
-            sw.WriteLine(" </DECLARHEAD>")
-            sw.WriteLine(" <DECLARBODY>")
+            StartBody(sw, nST, False)
             If nST = 1 Then
                 sw.WriteLine("  <HZ>1</HZ>")
             ElseIf nST = 2 Then
@@ -277,51 +255,13 @@ Partial Public Class F0100214
             End If
             sw.WriteLine(to_nil("HD5", IIf(FileN(3, 0), "1", "")))
             sw.WriteLine(to_nil("HFILL", FDate))
-            Dim S0() As String = Split(RdataN(0).Text, " ", 3)
-            ReDim Preserve S0(3)
-            ' The signer's name is the first name with only its first letter in capitals, followed
-            ' by the surname in capitals. On any error, the fallback gives initials followed by
-            ' the surname.
-            Try
-                sNAME = Mid(RdataN(2).Text, 1, 1).ToUpper & Mid(RdataN(2).Text, 2).ToLower & " " & _
-                             RdataN(1).Text.ToUpper
-            Catch ex As Exception
-                sNAME = IIf(IsNothing(RdataN(2).Text), "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
-                        IIf(IsNothing(RdataN(3).Text), "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
-            End Try
-            sw.WriteLine(to_nil("HBOS", sNAME))
-            sw.WriteLine(" </DECLARBODY>")
-            sw.WriteLine("</DECLAR>")
-            sw.Close()
+            EndFile(sw, False)
         End If
         If FileN(2, 0) Then
             c = c + 1
             ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(2, 2) + ".xml"
-            Dim sw As New System.IO.StreamWriter(S & "\" & FileN(2, 2) & ".xml", False, System.Text.Encoding.GetEncoding(1251))
-            sw.WriteLine("<?xml version=""1.0"" encoding=""windows-1251""?>")
-            sw.WriteLine("<DECLAR xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xsi:noNamespaceSchemaLocation=""" + cDoc & FileN(2, 1) & cDocVer & ".xsd"">")
-
-            sw.WriteLine(" <DECLARHEAD>")
-            sw.WriteLine("  <TIN>" & TN & "</TIN>")
-            sw.WriteLine("  <C_DOC>" & cDoc & "</C_DOC>")
-            sw.WriteLine("  <C_DOC_SUB>" & FileN(2, 1) & "</C_DOC_SUB>")
-            sw.WriteLine("  <C_DOC_VER>" & CDec(cDocVer) & "</C_DOC_VER>")
-            sw.WriteLine("  <C_DOC_TYPE>0</C_DOC_TYPE>")
-            sw.WriteLine("  <C_DOC_CNT>" & CN & "</C_DOC_CNT>")
-            sw.WriteLine("  <C_REG>" & num(Inf(1), 0) \ 100 & "</C_REG>")
-            sw.WriteLine("  <C_RAJ>" & num(Inf(1), 0) Mod 100 & "</C_RAJ>")
-            sw.WriteLine("  <PERIOD_MONTH>" & nMonth & "</PERIOD_MONTH>")
-            sw.WriteLine("  <PERIOD_TYPE>" & nType & "</PERIOD_TYPE>")
-            sw.WriteLine("  <PERIOD_YEAR>" & YR & "</PERIOD_YEAR>")
-            sw.WriteLine("  <C_STI_ORIG>" & num(Inf(1), 0) & "</C_STI_ORIG>")
-            sw.WriteLine("  <C_DOC_STAN>" & nST & "</C_DOC_STAN>")
-            ' Each annex links back to the main return as TYPE 2, NUM 1. The file name here must
-            ' match FileN(0, 2) exactly.
-            sw.WriteLine("  <LINKED_DOCS><DOC TYPE=""2"" NUM=""1""><C_DOC>" & cDoc & "</C_DOC><C_DOC_SUB>" & FileN(0, 1) & "</C_DOC_SUB><C_DOC_VER>" & CDec(cDocVer) & "</C_DOC_VER><C_DOC_TYPE>0</C_DOC_TYPE><C_DOC_CNT>" & CN & "</C_DOC_CNT><C_DOC_STAN>" & nST & "</C_DOC_STAN><FILENAME>" & FileN(0, 2) & ".XML</FILENAME></DOC></LINKED_DOCS>")
-            sw.WriteLine("  <D_FILL>" & FDate & "</D_FILL>")
-            sw.WriteLine("  <SOFTWARE>" & frmName & "</SOFTWARE>")
-            sw.WriteLine(" </DECLARHEAD>")
-            sw.WriteLine(" <DECLARBODY>")
+            Dim sw As StreamWriter = NewFile(S, FileN(2, 2), cDoc, FileN(2, 1), cDocVer, CN, nST, nMonth, nType)
+            StartBody(sw, nST, True)
             sw.WriteLine(to_nil("HTIN", TN))
             sw.WriteLine(to_nil("HZ" & IIf(nST = 1, "", IIf(nST = 2, "N", "U")), 1))
             sw.WriteLine("  <HZY>" & YR & "</HZY>")
@@ -345,45 +285,13 @@ Partial Public Class F0100214
             sw.WriteLine(to_nil("R07G3", Pole(24, 13).Text))
             If num(Pole(24, 9).Text, 2) > 0 Then sw.WriteLine(to_nil("M01", "1"))
 
-            Dim S0() As String = Split(RdataN(0).Text, " ", 3)
-            ReDim Preserve S0(3)
-            Try
-                sNAME = Mid(RdataN(2).Text, 1, 1).ToUpper & Mid(RdataN(2).Text, 2).ToLower & " " & _
-                             RdataN(1).Text.ToUpper
-            Catch ex As Exception
-                sNAME = IIf(IsNothing(RdataN(2).Text), "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
-                    IIf(IsNothing(RdataN(3).Text), "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
-            End Try
-            sw.WriteLine(to_nil("HBOS", sNAME))
-            sw.WriteLine(" </DECLARBODY>")
-            sw.WriteLine("</DECLAR>")
-            sw.Close()
+            EndFile(sw, False)
         End If
         If FileN(4, 0) Then
             c = c + 1
             ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(4, 2) + ".xml"
-            Dim sw As New System.IO.StreamWriter(S & "\" & FileN(4, 2) & ".xml", False, System.Text.Encoding.GetEncoding(1251))
-            sw.WriteLine("<?xml version=""1.0"" encoding=""windows-1251""?>")
-            sw.WriteLine("<DECLAR xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xsi:noNamespaceSchemaLocation=""" + cDoc & FileN(4, 1) & cDocVer & ".xsd"">")
-            sw.WriteLine(" <DECLARHEAD>")
-            sw.WriteLine("  <TIN>" & TN & "</TIN>")
-            sw.WriteLine("  <C_DOC>" & cDoc & "</C_DOC>")
-            sw.WriteLine("  <C_DOC_SUB>" & FileN(4, 1) & "</C_DOC_SUB>")
-            sw.WriteLine("  <C_DOC_VER>" & CDec(cDocVer) & "</C_DOC_VER>")
-            sw.WriteLine("  <C_DOC_TYPE>0</C_DOC_TYPE>")
-            sw.WriteLine("  <C_DOC_CNT>" & CN & "</C_DOC_CNT>")
-            sw.WriteLine("  <C_REG>" & num(Inf(1), 0) \ 100 & "</C_REG>")
-            sw.WriteLine("  <C_RAJ>" & num(Inf(1), 0) Mod 100 & "</C_RAJ>")
-            sw.WriteLine("  <PERIOD_MONTH>" & nMonth & "</PERIOD_MONTH>")
-            sw.WriteLine("  <PERIOD_TYPE>" & nType & "</PERIOD_TYPE>")
-            sw.WriteLine("  <PERIOD_YEAR>" & YR & "</PERIOD_YEAR>")
-            sw.WriteLine("  <C_STI_ORIG>" & num(Inf(1), 0) & "</C_STI_ORIG>")
-            sw.WriteLine("  <C_DOC_STAN>" & nST & "</C_DOC_STAN>")
-            sw.WriteLine("  <LINKED_DOCS><DOC TYPE=""2"" NUM=""1""><C_DOC>" & cDoc & "</C_DOC><C_DOC_SUB>" & FileN(0, 1) & "</C_DOC_SUB><C_DOC_VER>" & CDec(cDocVer) & "</C_DOC_VER><C_DOC_TYPE>0</C_DOC_TYPE><C_DOC_CNT>" & CN & "</C_DOC_CNT><C_DOC_STAN>" & nST & "</C_DOC_STAN><FILENAME>" & FileN(0, 2) & ".XML</FILENAME></DOC></LINKED_DOCS>")
-            sw.WriteLine("  <D_FILL>" & FDate & "</D_FILL>")
-            sw.WriteLine("  <SOFTWARE>" & frmName & "</SOFTWARE>")
-            sw.WriteLine(" </DECLARHEAD>")
-            sw.WriteLine(" <DECLARBODY>")
+            Dim sw As StreamWriter = NewFile(S, FileN(4, 2), cDoc, FileN(4, 1), cDocVer, CN, nST, nMonth, nType)
+            StartBody(sw, nST, True)
             sw.WriteLine(to_nil("HTIN", TN))
             sw.WriteLine(to_nil("HZ" & IIf(nST = 1, "", IIf(nST = 2, "N", "U")), 1))
             sw.WriteLine("  <HZY>" & YR & "</HZY>")
@@ -477,47 +385,15 @@ Partial Public Class F0100214
             sw.WriteLine(to_nil("R06G3", to_num(F4(5), 2)))
             sw.WriteLine(to_nil("R061G3", to_num(F4(6), 2)))
             sw.WriteLine(to_nil("R062G3", to_num(F4(7), 2)))
-            Dim S0() As String = Split(RdataN(0).Text, " ", 3)
-            ReDim Preserve S0(3)
-            Try
-                sNAME = Mid(RdataN(2).Text, 1, 1).ToUpper & Mid(RdataN(2).Text, 2).ToLower & " " & _
-                             RdataN(1).Text.ToUpper
-            Catch ex As Exception
-                sNAME = IIf(IsNothing(RdataN(2).Text), "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
-                        IIf(IsNothing(RdataN(3).Text), "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
-            End Try
-            sw.WriteLine(to_nil("HBOS", sNAME))
-            sw.WriteLine(" </DECLARBODY>")
-            sw.WriteLine("</DECLAR>")
-            sw.Close()
+            EndFile(sw, False)
         End If
         If FileN(5, 0) Then
             ' MPZ holds the land rows 42 to MaxRow as rows 1 to MaxRow - 41.
             FillMPZ()
             c = c + 1
             ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(5, 2) + ".xml"
-            Dim sw As New System.IO.StreamWriter(S & "\" & FileN(5, 2) & ".xml", False, System.Text.Encoding.GetEncoding(1251))
-            sw.WriteLine("<?xml version=""1.0"" encoding=""windows-1251""?>")
-            sw.WriteLine("<DECLAR xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xsi:noNamespaceSchemaLocation=""" + cDoc & FileN(5, 1) & cDocVer & ".xsd"">")
-            sw.WriteLine(" <DECLARHEAD>")
-            sw.WriteLine("  <TIN>" & TN & "</TIN>")
-            sw.WriteLine("  <C_DOC>" & cDoc & "</C_DOC>")
-            sw.WriteLine("  <C_DOC_SUB>" & FileN(5, 1) & "</C_DOC_SUB>")
-            sw.WriteLine("  <C_DOC_VER>" & CDec(cDocVer) & "</C_DOC_VER>")
-            sw.WriteLine("  <C_DOC_TYPE>0</C_DOC_TYPE>")
-            sw.WriteLine("  <C_DOC_CNT>" & CN & "</C_DOC_CNT>")
-            sw.WriteLine("  <C_REG>" & num(Inf(1), 0) \ 100 & "</C_REG>")
-            sw.WriteLine("  <C_RAJ>" & num(Inf(1), 0) Mod 100 & "</C_RAJ>")
-            sw.WriteLine("  <PERIOD_MONTH>" & nMonth & "</PERIOD_MONTH>")
-            sw.WriteLine("  <PERIOD_TYPE>" & nType & "</PERIOD_TYPE>")
-            sw.WriteLine("  <PERIOD_YEAR>" & YR & "</PERIOD_YEAR>")
-            sw.WriteLine("  <C_STI_ORIG>" & num(Inf(1), 0) & "</C_STI_ORIG>")
-            sw.WriteLine("  <C_DOC_STAN>" & nST & "</C_DOC_STAN>")
-            sw.WriteLine("  <LINKED_DOCS><DOC TYPE=""2"" NUM=""1""><C_DOC>" & cDoc & "</C_DOC><C_DOC_SUB>" & FileN(0, 1) & "</C_DOC_SUB><C_DOC_VER>" & CDec(cDocVer) & "</C_DOC_VER><C_DOC_TYPE>0</C_DOC_TYPE><C_DOC_CNT>" & CN & "</C_DOC_CNT><C_DOC_STAN>" & nST & "</C_DOC_STAN><FILENAME>" & FileN(0, 2) & ".XML</FILENAME></DOC></LINKED_DOCS>")
-            sw.WriteLine("  <D_FILL>" & FDate & "</D_FILL>")
-            sw.WriteLine("  <SOFTWARE>" & frmName & "</SOFTWARE>")
-            sw.WriteLine(" </DECLARHEAD>")
-            sw.WriteLine(" <DECLARBODY>")
+            Dim sw As StreamWriter = NewFile(S, FileN(5, 2), cDoc, FileN(5, 1), cDocVer, CN, nST, nMonth, nType)
+            StartBody(sw, nST, True)
             sw.WriteLine(to_nil("HTIN", TN))
             sw.WriteLine(to_nil("HZ" & IIf(nST = 1, "", IIf(nST = 2, "N", "U")), 1))
             sw.WriteLine("  <HZY>" & YR & "</HZY>")
@@ -565,19 +441,7 @@ Partial Public Class F0100214
               to_nil("R02" & j & "G3", to_num(Pole(41, j + 1).Text, 2)))
             Next j
             sw.WriteLine(to_nil("R03G3", to_num(Pole(41, 8).Text, 2)))
-            Dim S0() As String = Split(RdataN(0).Text, " ", 3)
-            ReDim Preserve S0(3)
-            Try
-                sNAME = Mid(RdataN(2).Text, 1, 1).ToUpper & Mid(RdataN(2).Text, 2).ToLower & " " & _
-                             RdataN(1).Text.ToUpper
-            Catch ex As Exception
-                sNAME = IIf(IsNothing(RdataN(2).Text), "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
-                        IIf(IsNothing(RdataN(3).Text), "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
-            End Try
-            sw.WriteLine(to_nil("HBOS", sNAME))
-            sw.WriteLine(" </DECLARBODY>")
-            sw.WriteLine("</DECLAR>")
-            sw.Close()
+            EndFile(sw, False)
         End If
         If FileN(6, 0) Then
             For k = 989 To 998
@@ -597,28 +461,8 @@ Partial Public Class F0100214
                         ' Here the running number is c, not nDoc. It must give the same CN * 100 +
                         ' n value that the main return's header linked for this scan.
                         ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(6, 2).ToString.Replace(CN.ToString.PadLeft(9, "0"c), (CN * 100 + c).ToString.PadLeft(9, "0"c)) & ".xml"
-                        Dim sw As New System.IO.StreamWriter(S & "\" & FileN(6, 2).ToString.Replace(CN.ToString.PadLeft(9, "0"c), (CN * 100 + c).ToString.PadLeft(9, "0"c)) & ".xml", False, System.Text.Encoding.GetEncoding(1251))
-                        sw.WriteLine("<?xml version=""1.0"" encoding=""windows-1251""?>")
-                        sw.WriteLine("<DECLAR xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xsi:noNamespaceSchemaLocation=""F1360102.xsd"">")
-                        sw.WriteLine(" <DECLARHEAD>")
-                        sw.WriteLine("  <TIN>" & TN & "</TIN>")
-                        sw.WriteLine("  <C_DOC>F13</C_DOC>")
-                        sw.WriteLine("  <C_DOC_SUB>601</C_DOC_SUB>")
-                        sw.WriteLine("  <C_DOC_VER>2</C_DOC_VER>")
-                        sw.WriteLine("  <C_DOC_TYPE>0</C_DOC_TYPE>")
-                        sw.WriteLine("  <C_DOC_CNT>" & CN * 100 + c & "</C_DOC_CNT>")
-                        sw.WriteLine("  <C_REG>" & num(Inf(1), 0) \ 100 & "</C_REG>")
-                        sw.WriteLine("  <C_RAJ>" & num(Inf(1), 0) Mod 100 & "</C_RAJ>")
-                        sw.WriteLine("  <PERIOD_MONTH>" & nMonth & "</PERIOD_MONTH>")
-                        sw.WriteLine("  <PERIOD_TYPE>" & nType & "</PERIOD_TYPE>")
-                        sw.WriteLine("  <PERIOD_YEAR>" & YR & "</PERIOD_YEAR>")
-                        sw.WriteLine("  <C_STI_ORIG>" & num(Inf(1), 0) & "</C_STI_ORIG>")
-                        sw.WriteLine("  <C_DOC_STAN>" & nST & "</C_DOC_STAN>")
-                        sw.WriteLine("  <LINKED_DOCS><DOC TYPE=""2"" NUM=""1""><C_DOC>" & cDoc & "</C_DOC><C_DOC_SUB>" & FileN(0, 1) & "</C_DOC_SUB><C_DOC_VER>" & CDec(cDocVer) & "</C_DOC_VER><C_DOC_TYPE>0</C_DOC_TYPE><C_DOC_CNT>" & CN & "</C_DOC_CNT><C_DOC_STAN>" & nST & "</C_DOC_STAN><FILENAME>" & FileN(0, 2) & ".XML</FILENAME></DOC></LINKED_DOCS>")
-                        sw.WriteLine("  <D_FILL>" & FDate & "</D_FILL>")
-                        sw.WriteLine("  <SOFTWARE>" & frmName & "</SOFTWARE>")
-                        sw.WriteLine(" </DECLARHEAD>")
-                        sw.WriteLine(" <DECLARBODY>")
+                        Dim sw As StreamWriter = NewFile(S, FileN(6, 2).ToString.Replace(CN.ToString.PadLeft(9, "0"c), (CN * 100 + c).ToString.PadLeft(9, "0"c)), "F13", "601", "02", CN * 100 + c, nST, nMonth, nType)
+                        StartBody(sw, nST, True)
                         sw.WriteLine(to_nil("HFILL", FDate))
                         sw.WriteLine(to_nil("HNUM", nDoc))
                         sw.WriteLine(to_nil("HSTI", Inf(1) & " " & Inf(2)))
@@ -631,15 +475,7 @@ Partial Public Class F0100214
                         sw.WriteLine(to_nil("FILLDOC", If(IsDate(Pole(k, 3).Text), CDate(Pole(k, 3).Text).ToString("ddMMyyyy"), "")))
                         sw.WriteLine(to_nil("R01G1S", Pole(k, 4).Text))
                         sw.WriteLine(to_nil("R01G1B", pdfBase64))
-                        Dim S0() As String = Split(RdataN(0).Text, " ", 3)
-                        ReDim Preserve S0(3)
-                        ' Scan files always use the initials form of the signer's name.
-                        sNAME = IIf(IsNothing(RdataN(2).Text), "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
-                                IIf(IsNothing(RdataN(3).Text), "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
-                        sw.WriteLine(to_nil("HBOS", sNAME))
-                        sw.WriteLine(" </DECLARBODY>")
-                        sw.WriteLine("</DECLAR>")
-                        sw.Close()
+                        EndFile(sw, True)
                     Catch ex As Exception
 
                     End Try
@@ -654,5 +490,62 @@ Partial Public Class F0100214
             mBox("Файл сформовано: " & ffNames, 1, 0, "ОК", "", "", "", mBoxTyp.Info, 260)
             mnuExp2Flash_Click()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Opens S\name.xml, in windows-1251 as its XML declaration says, and writes the header fields
+    ''' that every file of the declaration shares, up to C_DOC_STAN.
+    ''' </summary>
+    Private Function NewFile(ByVal S As String, ByVal name As String, ByVal doc As String, ByVal docSub As String, ByVal docVer As String, ByVal cnt As Integer, ByVal nST As Integer, ByVal nMonth As Integer, ByVal nType As Integer) As StreamWriter
+        Dim sw As New StreamWriter(S & "\" & name & ".xml", False, System.Text.Encoding.GetEncoding(1251))
+        sw.WriteLine("<?xml version=""1.0"" encoding=""windows-1251""?>")
+        sw.WriteLine("<DECLAR xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xsi:noNamespaceSchemaLocation=""" & doc & docSub & docVer & ".xsd"">")
+        sw.WriteLine(" <DECLARHEAD>")
+        sw.WriteLine("  <TIN>" & TN & "</TIN>")
+        sw.WriteLine("  <C_DOC>" & doc & "</C_DOC>")
+        sw.WriteLine("  <C_DOC_SUB>" & docSub & "</C_DOC_SUB>")
+        sw.WriteLine("  <C_DOC_VER>" & CDec(docVer) & "</C_DOC_VER>")
+        sw.WriteLine("  <C_DOC_TYPE>0</C_DOC_TYPE>")
+        sw.WriteLine("  <C_DOC_CNT>" & cnt & "</C_DOC_CNT>")
+        ' The number in Inf(1) is split at its last two digits, so 2650 gives C_REG 26 and C_RAJ
+        ' 50. C_STI_ORIG gets the whole number.
+        sw.WriteLine("  <C_REG>" & num(Inf(1), 0) \ 100 & "</C_REG>")
+        sw.WriteLine("  <C_RAJ>" & num(Inf(1), 0) Mod 100 & "</C_RAJ>")
+        sw.WriteLine("  <PERIOD_MONTH>" & nMonth & "</PERIOD_MONTH>")
+        sw.WriteLine("  <PERIOD_TYPE>" & nType & "</PERIOD_TYPE>")
+        sw.WriteLine("  <PERIOD_YEAR>" & YR & "</PERIOD_YEAR>")
+        sw.WriteLine("  <C_STI_ORIG>" & num(Inf(1), 0) & "</C_STI_ORIG>")
+        sw.WriteLine("  <C_DOC_STAN>" & nST & "</C_DOC_STAN>")
+        Return sw
+    End Function
+
+    ''' <summary>
+    ''' The rest of the header and the start of DECLARBODY. Every file but the main one links back
+    ''' to it as TYPE 2, NUM 1, by the name FileN(0, 2).
+    ''' </summary>
+    Private Sub StartBody(ByVal sw As StreamWriter, ByVal nST As Integer, ByVal linkMain As Boolean)
+        If linkMain Then sw.WriteLine("  <LINKED_DOCS><DOC TYPE=""2"" NUM=""1""><C_DOC>" & cDoc & "</C_DOC><C_DOC_SUB>" & FileN(0, 1) & "</C_DOC_SUB><C_DOC_VER>" & CDec(cDocVer) & "</C_DOC_VER><C_DOC_TYPE>0</C_DOC_TYPE><C_DOC_CNT>" & CN & "</C_DOC_CNT><C_DOC_STAN>" & nST & "</C_DOC_STAN><FILENAME>" & FileN(0, 2) & ".XML</FILENAME></DOC></LINKED_DOCS>")
+        sw.WriteLine("  <D_FILL>" & FDate & "</D_FILL>")
+        sw.WriteLine("  <SOFTWARE>" & frmName & "</SOFTWARE>")
+        sw.WriteLine(" </DECLARHEAD>")
+        sw.WriteLine(" <DECLARBODY>")
+    End Sub
+
+    ''' <summary>
+    ''' The signer (HBOS) and the end of the file. The name is the first name with only its first
+    ''' letter in capitals, followed by the surname in capitals; on any error, and always with
+    ''' initials, it is the initials followed by the surname.
+    ''' </summary>
+    Private Sub EndFile(ByVal sw As StreamWriter, ByVal initials As Boolean)
+        Dim byInitials As String = IIf(IsNothing(RdataN(2).Text), "", Strings.Left(RdataN(2).Text, 1) + ". ") + IIf(IsNothing(RdataN(3).Text), "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
+        Try
+            sNAME = If(initials, byInitials, Mid(RdataN(2).Text, 1, 1).ToUpper & Mid(RdataN(2).Text, 2).ToLower & " " & RdataN(1).Text.ToUpper)
+        Catch ex As Exception
+            sNAME = byInitials
+        End Try
+        sw.WriteLine(to_nil("HBOS", sNAME))
+        sw.WriteLine(" </DECLARBODY>")
+        sw.WriteLine("</DECLAR>")
+        sw.Close()
     End Sub
 End Class
