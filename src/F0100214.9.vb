@@ -259,15 +259,7 @@ Partial Public Class F0100214
         End If
         If FileN(2, 0) Then
             c = c + 1
-            ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(2, 2) + ".xml"
-            Dim sw As StreamWriter = NewFile(S, FileN(2, 2), cDoc, FileN(2, 1), cDocVer, CN, nST, nMonth, nType)
-            StartBody(sw, nST, True)
-            sw.WriteLine(to_nil("HTIN", TN))
-            sw.WriteLine(to_nil("HZ" & IIf(nST = 1, "", IIf(nST = 2, "N", "U")), 1))
-            sw.WriteLine("  <HZY>" & YR & "</HZY>")
-            If TP = 3 Then
-                sw.WriteLine(to_nil("HZYP", YR))
-            End If
+            Dim sw As StreamWriter = NewAnnex(S, 2, nST, nMonth, nType)
 
             ' Columns 1 to 9 of row 24 go to R011G5 to R019G5, and only when filled. Column 10 is
             ' not used.
@@ -289,15 +281,7 @@ Partial Public Class F0100214
         End If
         If FileN(4, 0) Then
             c = c + 1
-            ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(4, 2) + ".xml"
-            Dim sw As StreamWriter = NewFile(S, FileN(4, 2), cDoc, FileN(4, 1), cDocVer, CN, nST, nMonth, nType)
-            StartBody(sw, nST, True)
-            sw.WriteLine(to_nil("HTIN", TN))
-            sw.WriteLine(to_nil("HZ" & IIf(nST = 1, "", IIf(nST = 2, "N", "U")), 1))
-            sw.WriteLine("  <HZY>" & YR & "</HZY>")
-            If TP = 3 Then
-                sw.WriteLine(to_nil("HZYP", YR))
-            End If
+            Dim sw As StreamWriter = NewAnnex(S, 4, nST, nMonth, nType)
             ' There are two tables: k = 1 uses field rows 33 to 36 and k = 2 uses rows 37 to 40.
             ' For example, k = 2 with i = 1 reads row 37.
             For k = 1 To 2
@@ -391,15 +375,7 @@ Partial Public Class F0100214
             ' MPZ holds the land rows 42 to MaxRow as rows 1 to MaxRow - 41.
             FillMPZ()
             c = c + 1
-            ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(5, 2) + ".xml"
-            Dim sw As StreamWriter = NewFile(S, FileN(5, 2), cDoc, FileN(5, 1), cDocVer, CN, nST, nMonth, nType)
-            StartBody(sw, nST, True)
-            sw.WriteLine(to_nil("HTIN", TN))
-            sw.WriteLine(to_nil("HZ" & IIf(nST = 1, "", IIf(nST = 2, "N", "U")), 1))
-            sw.WriteLine("  <HZY>" & YR & "</HZY>")
-            If TP = 3 Then
-                sw.WriteLine(to_nil("HZYP", YR))
-            End If
+            Dim sw As StreamWriter = NewAnnex(S, 5, nST, nMonth, nType)
             Dim idat(12) As Decimal
             ' MPZ is read for its rows and columns 2 to 14, and column 12 is never written. A
             ' row is used only when column 2 or 3 has text.
@@ -516,6 +492,21 @@ Partial Public Class F0100214
         sw.WriteLine("  <PERIOD_YEAR>" & YR & "</PERIOD_YEAR>")
         sw.WriteLine("  <C_STI_ORIG>" & num(Inf(1), 0) & "</C_STI_ORIG>")
         sw.WriteLine("  <C_DOC_STAN>" & nST & "</C_DOC_STAN>")
+        Return sw
+    End Function
+
+    ''' <summary>
+    ''' Opens annex k of FileN and adds it to the list of files: its header, which links back to
+    ''' the main file, and the fields that every annex's body starts with.
+    ''' </summary>
+    Private Function NewAnnex(ByVal S As String, ByVal k As Integer, ByVal nST As Integer, ByVal nMonth As Integer, ByVal nType As Integer) As StreamWriter
+        ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(k, 2) + ".xml"
+        Dim sw As StreamWriter = NewFile(S, FileN(k, 2), cDoc, FileN(k, 1), cDocVer, CN, nST, nMonth, nType)
+        StartBody(sw, nST, True)
+        sw.WriteLine(to_nil("HTIN", TN))
+        sw.WriteLine(to_nil("HZ" & IIf(nST = 1, "", IIf(nST = 2, "N", "U")), 1))
+        sw.WriteLine("  <HZY>" & YR & "</HZY>")
+        If TP = 3 Then sw.WriteLine(to_nil("HZYP", YR))
         Return sw
     End Function
 
