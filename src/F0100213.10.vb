@@ -41,6 +41,9 @@ Partial Public Class F0100213
         ch03.Enabled = True
         ch04.Enabled = True
 
+        Pole(30, 3).Enabled = ch02.Checked
+        Pole(30, 4).Enabled = ch02.Checked
+
         Pole(30, 7).Enabled = ch03.Checked
         Pole(30, 8).Enabled = ch03.Checked
 

@@ -218,6 +218,8 @@ Partial Public Class F0100214
     Private Sub ch_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ch04.CheckedChanged, ch03.CheckedChanged, ch02.CheckedChanged
         ch03.Enabled = True
         ch04.Enabled = True
+        Pole(30, 3).Enabled = ch02.Checked
+        Pole(30, 4).Enabled = ch02.Checked
         Pole(30, 7).Enabled = ch03.Checked
         Pole(30, 8).Enabled = ch03.Checked
         Pole(30, 9).Enabled = ch04.Checked
