@@ -77,7 +77,7 @@ Partial Public Class F0100213
         Dim c As Integer
         Try
             c = CInt(Mid(CStr(sender.name), 4, 2))
-            OFD1.ShowDialog()
+            If OFD1.ShowDialog() <> DialogResult.OK Then Exit Sub
             ' Column 4 of the button's row shows the chosen file name.
             Pole(c, 4).Text = OFD1.SafeFileName
 
