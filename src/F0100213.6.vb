@@ -55,7 +55,7 @@ Partial Public Class F0100213
                 ' the parts differ from the remainder by cents. If sR is 0, the division throws
                 ' and MPZk stays partial.
                 MPZ(i, 13) = num((MPZ(i, 4) + MPZ(i, 5)) / sR, 2)
-                MPZ(i, 14) = num(MPZ(i, 13) * num(Pole(41, 8).Text, 2), 2)
+                MPZ(i, 14) = num((MPZ(i, 4) + MPZ(i, 5)) * num(Pole(41, 8).Text, 2) / sR, 2)
                 ' Length/3 is the column count of MPZk. Keys sit in row 0 and sums in row 2. The
                 ' last column is always an empty slot, because ReDim Preserve can grow only the
                 ' last dimension.
@@ -112,6 +112,7 @@ Partial Public Class F0100213
                                 Strings.Left(rr("NU"), 66) & "..."
                             Next
                         End If
+                        readZvit.Close()
                 End Select
             End If
         End If
@@ -153,15 +154,18 @@ Partial Public Class F0100213
                 If Pole(ABC, 6).Text = "" Then Pole(ABC, 6).BackColor = Color.Yellow
             End If
             Try
-                ' The cadastral number needs ":" as its 11th character. Text shorter than 11
-                ' characters throws inside Substring, the error is swallowed, and the field is not
-                ' flagged.
+                ' The cadastral number needs ":" as its 11th character. Non-empty text shorter than
+                ' 11 characters throws inside Substring, and the field is flagged in the handler.
                 If Not (Pole(ABC, 1).Text.Substring(10, 1) = ":" AndAlso Pole(ABC, 1).Text.Substring(10, 1) = ":") _
                 OrElse Pole(ABC, 1).Text.Substring(10, 1) <> ":" Then
                     Pole(ABC, 1).BackColor = Color.Yellow
                     Errors = "Невірний формат кадастрового номера"
                 End If
             Catch ex As Exception
+                If Pole(ABC, 1).Text <> "" Then
+                    Pole(ABC, 1).BackColor = Color.Yellow
+                    Errors = "Невірний формат кадастрового номера"
+                End If
             End Try
             If BCD = 2 Then 'назва рідного міста
                 Try
@@ -175,7 +179,9 @@ Partial Public Class F0100213
         ' Field 2613 is rechecked only for its colouring, and its message is discarded. The guard
         ' stops the call from recursing into itself.
         If ABC * 100 + BCD <> 26 * 100 + 13 Then
+            Dim lblColor As Color = tsLblError.ForeColor
             Errors(26 * 100 + 13)
+            tsLblError.ForeColor = lblColor
         End If
 
         ' With no error found, the field's Tag is shown as its hint.

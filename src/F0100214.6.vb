@@ -88,8 +88,13 @@ Partial Public Class F0100214
         End If
 
         ' Every check except the one for field 2613 also re-checks 2613, so that flag stays
-        ' current. The recursion stops because the call for 2613 does not recurse again.
-        If k * 100 + kk <> 2613 Then Call Errors(2613)
+        ' current, and keeps its own label colour. The recursion stops because the call for 2613
+        ' does not recurse again.
+        If k * 100 + kk <> 2613 Then
+            Dim lblColor As Color = tsLblError.ForeColor
+            Call Errors(2613)
+            tsLblError.ForeColor = lblColor
+        End If
         Try
             Select Case True
                 Case ttx = ""
