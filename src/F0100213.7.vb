@@ -90,6 +90,7 @@ Partial Public Class F0100213
                 End Try
             Next
         Else
+            readZvit.Close()
             ' With no saved report, the source is the report whose first 18 characters of GUIDzv
             ' match a key. The key is built from the first 10 characters of GUIDzv and the parts
             ' below.
@@ -113,6 +114,10 @@ Partial Public Class F0100213
                             Else
                                 If k.Item("ROW") = 100 Then
                                     Pole(0, 2).Text = k.Item("p2")
+                                ElseIf k.Item("ROW") = 109 Then
+                                    For a = 1 To 13
+                                        Pole(24, a + 7).Text = k.Item("p" & a).ToString
+                                    Next
                                 ElseIf k.Item("ROW") > 108 Then
                                     For a = 1 To 13
                                         Pole(k.Item("ROW") - 84, a).Text = k.Item("p" & a).ToString
@@ -144,6 +149,7 @@ Partial Public Class F0100213
                     comZvit.Parameters.AddWithValue("@GUIDzv", Mid(GUIDzv, 1, 10) & ZV & 2 & YR & MN.ToString("00"))
                     readZvit = comZvit.ExecuteReader
                     If Not readZvit.HasRows Then
+                        readZvit.Close()
                         comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                         comZvit.Parameters.AddWithValue("@GUIDzv", Mid(GUIDzv, 1, 10) & ZV & 1 & YR & MN.ToString("00"))
                         readZvit = comZvit.ExecuteReader
@@ -162,6 +168,10 @@ Partial Public Class F0100213
 
                                 If k.Item("ROW") = 100 Then
                                     Pole(0, 2).Text = k.Item("p2")
+                                ElseIf k.Item("ROW") = 109 Then
+                                    For a = 1 To 13
+                                        Pole(24, a + 7).Text = k.Item("p" & a).ToString
+                                    Next
                                 ElseIf k.Item("ROW") > 108 Then
                                     For a = 1 To 13
                                         Try
@@ -198,10 +208,12 @@ Partial Public Class F0100213
                     comZvit.Parameters.AddWithValue("@GUIDzv", Mid(GUIDzv, 1, 10) & ZV & 3 & YR - 1 & "04")
                     readZvit = comZvit.ExecuteReader
                     If Not readZvit.HasRows Then
+                        readZvit.Close()
                         comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                         comZvit.Parameters.AddWithValue("@GUIDzv", Mid(GUIDzv, 1, 10) & ZV & 2 & YR - 1 & "04")
                         readZvit = comZvit.ExecuteReader
                         If Not readZvit.HasRows Then
+                            readZvit.Close()
                             comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                             comZvit.Parameters.AddWithValue("@GUIDzv", Mid(GUIDzv, 1, 10) & ZV & 1 & YR - 1 & "04")
                             readZvit = comZvit.ExecuteReader
