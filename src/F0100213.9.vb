@@ -576,7 +576,11 @@ Partial Public Class F0100213
             sw.WriteLine("</DECLAR>")
             sw.Close()
         End If
-        If FileN(6, 0) Then
+        If FileN(6, 0) Or FileN(1, 0) Or FileN(2, 0) Or FileN(3, 0) Or FileN(4, 0) Or FileN(5, 0) Then
+            nDoc = 0
+            For i = 1 To 5
+                If FileN(i, 0) Then nDoc = nDoc + 1
+            Next
             For k = 89 To 98
                 If Pole(k, 4).Text <> "" Then
                     ' Both counters advance before the Try. A scan whose PDF cannot be read still
@@ -592,10 +596,10 @@ Partial Public Class F0100213
                         ' The whole PDF is read into memory and embedded as Base64 in R01G1B,
                         ' which grows it by a third. A 300000-byte scan becomes 400000 characters.
                         Dim pdfBase64 As String = Convert.ToBase64String(File.ReadAllBytes(pathPDF))
-                        ' Here the running number is c, not nDoc. It must give the same CN * 100 +
+                        ' Here the running number is nDoc. It must give the same CN * 100 +
                         ' n value that the main return's header linked for this scan.
-                        ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(6, 2).ToString.Replace(CN.ToString.PadLeft(9, "0"c), (CN * 100 + c).ToString.PadLeft(9, "0"c)) & ".xml"
-                        Dim sw As New System.IO.StreamWriter(S & "\" & FileN(6, 2).ToString.Replace(CN.ToString.PadLeft(9, "0"c), (CN * 100 + c).ToString.PadLeft(9, "0"c)) & ".xml", False, System.Text.Encoding.GetEncoding(1251))
+                        ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(6, 2).ToString.Replace(CN.ToString.PadLeft(9, "0"c), (CN * 100 + nDoc).ToString.PadLeft(9, "0"c)) & ".xml"
+                        Dim sw As New System.IO.StreamWriter(S & "\" & FileN(6, 2).ToString.Replace(CN.ToString.PadLeft(9, "0"c), (CN * 100 + nDoc).ToString.PadLeft(9, "0"c)) & ".xml", False, System.Text.Encoding.GetEncoding(1251))
                         sw.WriteLine("<?xml version=""1.0"" encoding=""windows-1251""?>")
                         sw.WriteLine("<DECLAR xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xsi:noNamespaceSchemaLocation=""F1360102.xsd"">")
                         sw.WriteLine(" <DECLARHEAD>")
@@ -604,7 +608,7 @@ Partial Public Class F0100213
                         sw.WriteLine("  <C_DOC_SUB>601</C_DOC_SUB>")
                         sw.WriteLine("  <C_DOC_VER>2</C_DOC_VER>")
                         sw.WriteLine("  <C_DOC_TYPE>0</C_DOC_TYPE>")
-                        sw.WriteLine("  <C_DOC_CNT>" & CN * 100 + c & "</C_DOC_CNT>")
+                        sw.WriteLine("  <C_DOC_CNT>" & CN * 100 + nDoc & "</C_DOC_CNT>")
                         sw.WriteLine("  <C_REG>" & num(Inf(1), 0) \ 100 & "</C_REG>")
                         sw.WriteLine("  <C_RAJ>" & num(Inf(1), 0) Mod 100 & "</C_RAJ>")
                         sw.WriteLine("  <PERIOD_MONTH>" & nMonth & "</PERIOD_MONTH>")

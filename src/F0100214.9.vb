@@ -419,7 +419,11 @@ Partial Public Class F0100214
             sw.WriteLine(to_nil("R03G3", to_num(Pole(41, 8).Text, 2)))
             EndFile(sw, False)
         End If
-        If FileN(6, 0) Then
+        If FileN(6, 0) Or FileN(1, 0) Or FileN(2, 0) Or FileN(3, 0) Or FileN(4, 0) Or FileN(5, 0) Then
+            nDoc = 0
+            For i = 1 To 5
+                If FileN(i, 0) Then nDoc = nDoc + 1
+            Next
             For k = 989 To 998
                 If Pole(k, 4).Text <> "" Then
                     ' Both counters advance before the Try. A scan whose PDF cannot be read still
@@ -434,10 +438,10 @@ Partial Public Class F0100214
                         ' The whole PDF is read into memory and embedded as Base64 in R01G1B,
                         ' which grows it by a third. A 300000-byte scan becomes 400000 characters.
                         Dim pdfBase64 As String = Convert.ToBase64String(File.ReadAllBytes(pathPDF))
-                        ' Here the running number is c, not nDoc. It must give the same CN * 100 +
+                        ' Here the running number is nDoc. It must give the same CN * 100 +
                         ' n value that the main return's header linked for this scan.
-                        ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(6, 2).ToString.Replace(CN.ToString.PadLeft(9, "0"c), (CN * 100 + c).ToString.PadLeft(9, "0"c)) & ".xml"
-                        Dim sw As StreamWriter = NewFile(S, FileN(6, 2).ToString.Replace(CN.ToString.PadLeft(9, "0"c), (CN * 100 + c).ToString.PadLeft(9, "0"c)), "F13", "601", "02", CN * 100 + c, nST, nMonth, nType)
+                        ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(6, 2).ToString.Replace(CN.ToString.PadLeft(9, "0"c), (CN * 100 + nDoc).ToString.PadLeft(9, "0"c)) & ".xml"
+                        Dim sw As StreamWriter = NewFile(S, FileN(6, 2).ToString.Replace(CN.ToString.PadLeft(9, "0"c), (CN * 100 + nDoc).ToString.PadLeft(9, "0"c)), "F13", "601", "02", CN * 100 + nDoc, nST, nMonth, nType)
                         StartBody(sw, nST, True)
                         sw.WriteLine(to_nil("HFILL", FDate))
                         sw.WriteLine(to_nil("HNUM", nDoc))

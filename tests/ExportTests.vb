@@ -25,6 +25,23 @@ Public Class ExportTests
         Return IO.Directory.GetFiles(IO.Path.Combine(Dir, folder), "1606" & tin & "*" & ext).ToDictionary(Function(p) IO.Path.GetFileNameWithoutExtension(p).Substring(14, 8), Function(p) p)
     End Function
 
+    ''' <summary>Picks a file with the file dialog of a scan row's button, as the user does.</summary>
+    Private Sub Attach(ByVal f As Global.WelvaZa.F0100214, ByVal row As Integer, ByVal file As String)
+        Reply = Sub(d)
+                    d.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                    d.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                End Sub
+        CType(f.Controls("Gr9").Controls("btn" & row), Button).PerformClick()
+        Reply = Nothing
+    End Sub
+
+    ''' <summary>Mono keeps the file dialog's form, owned by the declaration, until the finalizer disposes it.</summary>
+    Private Sub CloseWithDialog(ByVal f As Global.WelvaZa.F0100214)
+        Reply = Nothing
+        CType(GetType(CommonDialog).GetField("form", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f.OFD1), Form).Dispose()
+        Close(f)
+    End Sub
+
     Private Function Xml(ByVal file As String) As XmlDocument
         Xml = New XmlDocument
         Xml.Load(file)
@@ -94,21 +111,13 @@ Public Class ExportTests
                     Type(Pole(24, 1), "3000")
                     f.cmbTabl.SelectedIndex = 8
                     Type(Pole(989, 1), "Паспорт")
-                    Reply = Sub(d)
-                                d.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = scan
-                                d.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
-                            End Sub
-                    CType(f.Controls("Gr9").Controls("btn989"), Button).PerformClick()
-                    Reply = Nothing
+                    Attach(f, 989, scan)
                     Assert.Equal({"Паспорт", "1", "скан.pdf"}, {Pole(989, 1).Text, Pole(989, 2).Text, Pole(989, 4).Text})
                     guid = GUIDzv
                     Assert.True(IO.File.Exists(IO.Path.Combine(Dir, "fop", "scans", guid & "01.pdf")))
                     f.Button2.PerformClick()
                 Finally
-                    Reply = Nothing
-                    ' Mono keeps the file dialog's form, owned by this form, until the finalizer disposes it.
-                    CType(GetType(CommonDialog).GetField("form", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f.OFD1), Form).Dispose()
-                    Close(f)
+                    CloseWithDialog(f)
                 End Try
             End Sub)
         Dim files = Written("send", "5555555552", ".xml")
@@ -117,6 +126,32 @@ Public Class ExportTests
         Assert.Equal("Паспорт", d1.SelectSingleNode("//NAMEDOC").InnerText)
         Assert.Equal(IO.File.ReadAllBytes(scan), Convert.FromBase64String(d1.SelectSingleNode("//R01G1B").InnerText))
         Assert.Contains(IO.Path.GetFileName(scanFile).ToUpper, Xml(files("F0100214")).SelectNodes("//LINKED_DOCS/DOC/FILENAME").Cast(Of XmlNode).Select(Function(n) n.InnerText.ToUpper))
+    End Sub
+
+    <Fact>
+    Public Sub EachLinkedScanIsWrittenUnderItsLinkNumberAlsoWithoutAName()
+        Dim scan As String = IO.Path.Combine(IO.Path.GetTempPath(), "скан.pdf")
+        IO.File.WriteAllText(scan, "%PDF-1.4 скан")
+        Array.ForEach(IO.Directory.GetFiles(IO.Path.Combine(Dir, "send"), "*5555555555*"), AddressOf IO.File.Delete)
+        Run(Sub()
+                Dim f = Open("5555555555", 2024, 1)
+                Try
+                    Type(Pole(16, 1), "100000")
+                    Type(Pole(24, 1), "3000")
+                    f.cmbTabl.SelectedIndex = 8
+                    Attach(f, 989, scan)
+                    Attach(f, 990, scan)
+                    f.Button2.PerformClick()
+                Finally
+                    CloseWithDialog(f)
+                End Try
+            End Sub)
+        Dim links = Xml(IO.Directory.GetFiles(IO.Path.Combine(Dir, "send"), "*5555555555F0100214*.xml").Single()).SelectNodes("//LINKED_DOCS/DOC[C_DOC='F13']").Cast(Of XmlNode).ToList()
+        Assert.Equal(2, links.Count)
+        For Each link In links
+            Dim d = Xml(IO.Directory.GetFiles(IO.Path.Combine(Dir, "send")).Single(Function(p) String.Equals(IO.Path.GetFileName(p), link("FILENAME").InnerText, StringComparison.OrdinalIgnoreCase)))
+            Assert.Equal({link.Attributes("NUM").Value, link("C_DOC_CNT").InnerText}, {d.SelectSingleNode("//HNUM").InnerText, d.SelectSingleNode("//C_DOC_CNT").InnerText})
+        Next
     End Sub
 
     <Fact>
