@@ -117,7 +117,7 @@ Partial Public Class F0100214
 
     ''' <summary>
     ''' Names of exactly six characters come here. For "btn989", k = 989, so the scan is slot 1 and
-    ''' is saved as GUIDzv &amp; "01" plus the last four characters of the picked file name. An
+    ''' is saved as GUIDzv &amp; "01" plus the extension of the picked file name (.jpeg as .jpg). An
     ''' existing file is overwritten. Columns 4, 3 and 2 of row k receive the file name, today's
     ''' date and the slot number.
     ''' </summary>
@@ -130,7 +130,13 @@ Partial Public Class F0100214
             Pole(k, 3).Text = Now.ToShortDateString
             Pole(k, 2).Text = k - 988
             System.IO.Directory.CreateDirectory(Application.StartupPath & "\fop\scans\")
-            System.IO.File.Copy(OFD1.FileName, Application.StartupPath & "\fop\scans\" & GUIDzv & (k - 988).ToString.PadLeft(2, "0"c) & Microsoft.VisualBasic.Right(OFD1.SafeFileName, 4), True)
+            Dim ext As String = System.IO.Path.GetExtension(OFD1.SafeFileName).ToLower
+            If ext = ".jpeg" Then ext = ".jpg"
+            Dim baseName As String = Application.StartupPath & "\fop\scans\" & GUIDzv & (k - 988).ToString.PadLeft(2, "0"c)
+            For Each oldExt As String In {".pdf", ".jpg", ".png"}
+                If oldExt <> ext Then System.IO.File.Delete(baseName & oldExt)
+            Next
+            System.IO.File.Copy(OFD1.FileName, baseName & ext, True)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
