@@ -7,7 +7,7 @@ Partial Public Class F0100213
         ReDim MPZ(50, 14)
         Try
             ' Rows 42-53 map to MPZ rows 1-12. An exception ends the loop, so the later rows stay
-            ' Nothing.
+            ' Nothing. A row with no area keeps 0 as its amount per unit.
             For j As Integer = 42 To 53
                 MPZ(j - 41, 2) = Pole(j, 1).Text
                 MPZ(j - 41, 3) = Pole(j, 2).Text
@@ -16,7 +16,7 @@ Partial Public Class F0100213
                 If Pole(j, 1).Text = "" Then
                     ' With Pole(j,1) empty, the amount is stored per unit of columns 4+5 (col 7).
                     ' Otherwise it is stored whole (col 6).
-                    MPZ(j - 41, 7) = num(num(Pole(j, 5).Text, 2) / (MPZ(j - 41, 4) + MPZ(j - 41, 5)), 2)
+                    MPZ(j - 41, 7) = If(MPZ(j - 41, 4) + MPZ(j - 41, 5) = 0, 0, num(num(Pole(j, 5).Text, 2) / (MPZ(j - 41, 4) + MPZ(j - 41, 5)), 2))
                 Else
                     MPZ(j - 41, 6) = num(Pole(j, 5).Text, 2)
                 End If

@@ -14,7 +14,7 @@ Partial Public Class F0100214
                 If Not Pole(i, 1).Text = "" Then
                     MPZ(i - 41, 6) = num(Pole(i, 5).Text, 2)
                 Else
-                    MPZ(i - 41, 7) = num((num(Pole(i, 5).Text, 2) / (MPZ(i - 41, 4) + MPZ(i - 41, 5))), 2)
+                    MPZ(i - 41, 7) = If(MPZ(i - 41, 4) + MPZ(i - 41, 5) = 0, 0, num((num(Pole(i, 5).Text, 2) / (MPZ(i - 41, 4) + MPZ(i - 41, 5))), 2))
                 End If
                 MPZ(i - 41, 8) = IIf(YR < 2024, 0.04, 0.05)
                 MPZ(i - 41, 9) = num(Pole(i, 6).Text, 0)
@@ -61,7 +61,7 @@ Partial Public Class F0100214
                 ' 33.33 and 33.34.
                 If j < Min_db Then
                     ITog_db = ITog_db + MPZ(j, 14)
-                Else
+                ElseIf j = Min_db Then
                     MPZ(j, 14) = num(Pole(41, 8).Text, 2) - ITog_db
                 End If
                 MPZ(j, 13) = num(((MPZ(j, 4) + MPZ(j, 5)) / s2), 2)

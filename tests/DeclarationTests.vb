@@ -95,6 +95,12 @@ Public Class DeclarationTests
                     ' A number too short for a cadastral number finds no community.
                     Type(Pole(43, 1), "53240")
                     Assert.Equal("", Pole(43, 2).Text)
+                    ' An empty row between filled ones does not end the sum.
+                    Type(Pole(45, 1), "5324086201:01:001:0002")
+                    Type(Pole(45, 3), "1")
+                    Type(Pole(45, 5), "100000")
+                    Type(Pole(45, 6), "12")
+                    Assert.Equal({10000D, 9000D}, {num(Pole(41, 1).Text), num(Pole(41, 8).Text)})
                     Raise(f.btAddRow, "OnClick", EventArgs.Empty)
                     Assert.Same(f.Panel3.Controls("txt5101"), Pole(51, 1))
                     Assert.Equal(Pole(50, 6).Left, Pole(51, 6).Left)
