@@ -66,10 +66,9 @@ Partial Public Class F0100214
 
             End If
             Try
-                ' A cadastral number needs ':' at zero-based positions 10, 13 and 17. Text shorter
-                ' than 18 characters makes Substring throw, the catch swallows it, and that text
-                ' is not marked.
-                If Pole(k, 1).Text.Substring(10, 1) <> ":" OrElse Pole(k, 1).Text.Substring(13, 1) <> ":" OrElse Pole(k, 1).Text.Substring(17, 1) <> ":" Then
+                ' A cadastral number needs ':' at zero-based positions 10, 13 and 17. Filled text
+                ' shorter than 18 characters is marked as well.
+                If Pole(k, 1).Text <> "" AndAlso (Pole(k, 1).Text.Length < 18 OrElse Pole(k, 1).Text.Substring(10, 1) <> ":" OrElse Pole(k, 1).Text.Substring(13, 1) <> ":" OrElse Pole(k, 1).Text.Substring(17, 1) <> ":") Then
                     Pole(k, 1).BackColor = Color.Yellow
                     ttx &= "Невірний формат кадастрового номера"
                 End If

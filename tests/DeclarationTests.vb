@@ -95,6 +95,7 @@ Public Class DeclarationTests
                     ' A number too short for a cadastral number finds no community.
                     Type(Pole(43, 1), "53240")
                     Assert.Equal("", Pole(43, 2).Text)
+                    Assert.Equal(Drawing.Color.Yellow, Pole(43, 1).BackColor)
                     ' An empty row between filled ones does not end the sum.
                     Type(Pole(45, 1), "5324086201:01:001:0002")
                     Type(Pole(45, 3), "1")
