@@ -344,7 +344,7 @@ Partial Class F0100213
         '
         'OFD1
         '
-        Me.OFD1.DefaultExt = "*.pdf"
+        Me.OFD1.DefaultExt = "pdf"
         Me.OFD1.Filter = "PDF|*.pdf"
         '
         'chESV

@@ -188,7 +188,7 @@ Partial Class F0100214
         Me.txt98901.TabIndex = 223
         Me.txt98901.Tag = "Сума доходу за рік"
         Me.txt98901.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.OFD1.DefaultExt = "*.pdf"
+        Me.OFD1.DefaultExt = "pdf"
         Me.OFD1.Filter = "PDF|*.pdf|JPG, PNG|*.jpg;*.png"
         Me.Label55.AutoSize = True
         Me.Label55.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
