@@ -101,8 +101,8 @@ Partial Public Class F0100214
             FlTǸ = False
         Next
 
-        ' Groups 25 to 41 become row types 109 to 125, with 30 fields each. A failure skips only
-        ' that row.
+        ' Groups 25 to 41 become row types 109 to 125, with 30 fields each. A failure stops the
+        ' save and is passed on to the caller.
         For gr = 25 To 41
             Try
                 ICm.Parameters.Clear()
@@ -122,7 +122,7 @@ Partial Public Class F0100214
                 FlTǸ = False
 
             Catch ex As Exception
-
+                Throw
             End Try
 
         Next
