@@ -285,8 +285,8 @@ Partial Public Class F0100213
                 sNAME = Mid(RdataN(2).Text, 1, 1).ToUpper & Mid(RdataN(2).Text, 2).ToLower & " " & _
                              RdataN(1).Text.ToUpper
             Catch ex As Exception
-                sNAME = IIf(IsNothing(RdataN(2).Text), "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
-                        IIf(IsNothing(RdataN(3).Text), "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
+                sNAME = IIf(RdataN(2).Text = "", "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
+                        IIf(RdataN(3).Text = "", "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
             End Try
             sw.WriteLine(to_nil("HBOS", sNAME))
             sw.WriteLine(" </DECLARBODY>")
@@ -350,8 +350,8 @@ Partial Public Class F0100213
                 sNAME = Mid(RdataN(2).Text, 1, 1).ToUpper & Mid(RdataN(2).Text, 2).ToLower & " " & _
                              RdataN(1).Text.ToUpper
             Catch ex As Exception
-                sNAME = IIf(IsNothing(RdataN(2).Text), "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
-                    IIf(IsNothing(RdataN(3).Text), "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
+                sNAME = IIf(RdataN(2).Text = "", "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
+                    IIf(RdataN(3).Text = "", "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
             End Try
             sw.WriteLine(to_nil("HBOS", sNAME))
             sw.WriteLine(" </DECLARBODY>")
@@ -482,8 +482,8 @@ Partial Public Class F0100213
                 sNAME = Mid(RdataN(2).Text, 1, 1).ToUpper & Mid(RdataN(2).Text, 2).ToLower & " " & _
                              RdataN(1).Text.ToUpper
             Catch ex As Exception
-                sNAME = IIf(IsNothing(RdataN(2).Text), "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
-                        IIf(IsNothing(RdataN(3).Text), "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
+                sNAME = IIf(RdataN(2).Text = "", "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
+                        IIf(RdataN(3).Text = "", "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
             End Try
             sw.WriteLine(to_nil("HBOS", sNAME))
             sw.WriteLine(" </DECLARBODY>")
@@ -568,8 +568,8 @@ Partial Public Class F0100213
                 sNAME = Mid(RdataN(2).Text, 1, 1).ToUpper & Mid(RdataN(2).Text, 2).ToLower & " " & _
                              RdataN(1).Text.ToUpper
             Catch ex As Exception
-                sNAME = IIf(IsNothing(RdataN(2).Text), "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
-                        IIf(IsNothing(RdataN(3).Text), "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
+                sNAME = IIf(RdataN(2).Text = "", "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
+                        IIf(RdataN(3).Text = "", "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
             End Try
             sw.WriteLine(to_nil("HBOS", sNAME))
             sw.WriteLine(" </DECLARBODY>")
@@ -636,8 +636,8 @@ Partial Public Class F0100213
                         Dim S0() As String = Split(RdataN(0).Text, " ", 3)
                         ReDim Preserve S0(3)
                         ' Scan files always use the initials form of the signer's name.
-                        sNAME = IIf(IsNothing(RdataN(2).Text), "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
-                                IIf(IsNothing(RdataN(3).Text), "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
+                        sNAME = IIf(RdataN(2).Text = "", "", Strings.Left(RdataN(2).Text, 1) + ". ") + _
+                                IIf(RdataN(3).Text = "", "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
                         sw.WriteLine(to_nil("HBOS", sNAME))
                         sw.WriteLine(" </DECLARBODY>")
                         sw.WriteLine("</DECLAR>")

@@ -532,7 +532,7 @@ Partial Public Class F0100214
     ''' initials, it is the initials followed by the surname.
     ''' </summary>
     Private Sub EndFile(ByVal sw As StreamWriter, ByVal initials As Boolean)
-        Dim byInitials As String = IIf(IsNothing(RdataN(2).Text), "", Strings.Left(RdataN(2).Text, 1) + ". ") + IIf(IsNothing(RdataN(3).Text), "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
+        Dim byInitials As String = IIf(RdataN(2).Text = "", "", Strings.Left(RdataN(2).Text, 1) + ". ") + IIf(RdataN(3).Text = "", "", Strings.Left(RdataN(3).Text, 1) + ". ") + RdataN(1).Text
         Try
             sNAME = If(initials, byInitials, Mid(RdataN(2).Text, 1, 1).ToUpper & Mid(RdataN(2).Text, 2).ToLower & " " & RdataN(1).Text.ToUpper)
         Catch ex As Exception

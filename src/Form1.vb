@@ -71,6 +71,7 @@ Public Class Form1
             ' With no Info row, the tax office code is asked for before any field can be filled.
             Form2.ShowDialog()
         End If
+        DR.Close()
 
         '---------------------------------------------------------------Event Leave prop textbox ----
         For i As Integer = 0 To 17
@@ -264,6 +265,7 @@ Public Class Form1
                 End If
             Next
         End If
+        DR.Close()
     End Sub
 
     Private Sub RedimRData()                                                                       ' инфо u ComSQL
@@ -285,11 +287,11 @@ Public Class Form1
         RData.HBNK(2) = RdataN(16).Text                                                                     ' ЄДРПОУ банку
         RData.HBNK(3) = RdataN(17).Text                                                                     ' назва банку
         ' Example: surname КОВАЛЬ, name ІВАН, patronymic ПЕТРОВИЧ give "КОВАЛЬ І.П.".
-        RData.HDIR(1, 3) = RdataN(1).Text + " " & IIf(IsNothing(RdataN(2).Text), "", Mid(RdataN(2).Text, 1, 1) + ".") & IIf(RdataN(3).Text = "", "", Mid(RdataN(3).Text, 1, 1) + ".")
+        RData.HDIR(1, 3) = RdataN(1).Text + " " & IIf(RdataN(2).Text = "", "", Mid(RdataN(2).Text, 1, 1) + ".") & IIf(RdataN(3).Text = "", "", Mid(RdataN(3).Text, 1, 1) + ".")
         ' The same data gives "І. П. КОВАЛЬ".
-        RData.HDIR(1, 4) = IIf(IsNothing(RdataN(2).Text), "", Mid(RdataN(2).Text, 1, 1) + ". ") & IIf(RdataN(3).Text = "", "", Mid(RdataN(3).Text, 1, 1) + ". ") & RdataN(1).Text          ' ПІП керівника (2 - залежно від статі)
+        RData.HDIR(1, 4) = IIf(RdataN(2).Text = "", "", Mid(RdataN(2).Text, 1, 1) + ". ") & IIf(RdataN(3).Text = "", "", Mid(RdataN(3).Text, 1, 1) + ". ") & RdataN(1).Text          ' ПІП керівника (2 - залежно від статі)
         ' The same data gives "Іван КОВАЛЬ".
-        RData.HDIR(1, 5) = IIf(IsNothing(RdataN(2).Text), "", UCase(Mid(RdataN(2).Text, 1, 1)) + LCase(Mid(RdataN(2).Text, 2))) & " " & UCase(RdataN(1).Text)          ' ПІП керівника (відмінок)
+        RData.HDIR(1, 5) = IIf(RdataN(2).Text = "", "", UCase(Mid(RdataN(2).Text, 1, 1)) + LCase(Mid(RdataN(2).Text, 2))) & " " & UCase(RdataN(1).Text)          ' ПІП керівника (відмінок)
         RData.HZIP = RdataN(4).Text                                                                         ' індекс
         RData.HSTREET = RdataN(8).Text                                                                         ' вулиця
         RData.HBUILD = RdataN(9).Text                                                                         ' будинок
