@@ -44,8 +44,11 @@ Public Class Form2
                 Dim comand2 As New OleDbCommand("SELECT * FROM D_KATOTTG WHERE C_REGION=" & num(Mid(TextBox1.Text, 1, 2), 0) & " and N_LEVEL=1", dbSpr)
                 Dim rdr As OleDbDataReader
                 rdr = comand2.ExecuteReader()
-                If rdr.HasRows Then rdr.Read() : TextBox0.Text = UCase(rdr("NAME")) : rdr.Close()
-                rdr.Close()
+                Try
+                    If rdr.HasRows Then rdr.Read() : TextBox0.Text = UCase(rdr("NAME")) : rdr.Close()
+                Finally
+                    rdr.Close()
+                End Try
             Catch ex As Exception : TextBox0.Text = ""
             End Try
 
@@ -53,9 +56,12 @@ Public Class Form2
                 Dim comand As New OleDbCommand("SELECT * FROM D_RAJ_00 WHERE C_REG=" & num(Mid(TextBox1.Text, 1, 2), 0) & " and C_RAJ=" & num(Mid(TextBox1.Text, 3, 2), 0) & "", dbSpr)
                 Dim rdr As OleDbDataReader
                 rdr = comand.ExecuteReader()
-                If rdr.HasRows Then rdr.Read() : TextBox2.Text = UCase(rdr("NAME_STI_F")) : rdr.Close() Else TextBox2.Text = "ДПІ не знайдено в довіднику"
-                rdr.Close()
-            Catch ex As Exception : TextBox1.Text = ""
+                Try
+                    If rdr.HasRows Then rdr.Read() : TextBox2.Text = UCase(rdr("NAME_STI_F")) : rdr.Close() Else TextBox2.Text = "ДПІ не знайдено в довіднику"
+                Finally
+                    rdr.Close()
+                End Try
+            Catch ex As Exception : TextBox2.Text = ""
             End Try
         End If
     End Sub
