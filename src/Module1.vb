@@ -196,6 +196,7 @@ Module Module1
         For i As Integer = 0 To 3
             If i < mKOL Then
                 Dialog1.Controls("bt" & i).Text = mBt(i)
+                Dialog1.Controls("bt" & i).Visible = True
             Else
                 Dialog1.Controls("bt" & i).Visible = False
             End If
@@ -452,7 +453,7 @@ Module Module1
         If SelCity.Lvl_n(2) <> "" And SelCity.Lvl_n(5) = "" Then SelCity.T_Name &= IIf(SelCity.T_Name <> "", ", ", "") & SelCity.Lvl_n(2)  ' це, якщо ДОД не запрацював
         If SelCity.Lvl_n(4) <> "" Then SelCity.T_Name &= IIf(SelCity.T_Name <> "", ", ", "") & SelCity.Lvl_n(4)
         If SelCity.Lvl_n(5) <> "" Then SelCity.T_Name &= IIf(SelCity.T_Name <> "", ", ", "") & SelCity.Lvl_n(5)
-        If SelCity.Lvl_n(4) = "" AndAlso SelCity.Lvl_n(5) = "" Then SelCity.T_Name &= IIf(SelCity.T_Name <> "", ", ", "") & SelCity.Lvl_n(3)
+        If SelCity.Lvl_n(4) = "" AndAlso SelCity.Lvl_n(5) = "" AndAlso SelCity.Lvl_n(3) <> "" Then SelCity.T_Name &= IIf(SelCity.T_Name <> "", ", ", "") & SelCity.Lvl_n(3)
 
         ' The community core code comes from LEVEL_DOD for level 5 and from LEVEL_3 otherwise.
         ' When that is empty it falls back to the settlement's own code.
@@ -480,17 +481,21 @@ Module Module1
         ' level-4-and-deeper settlements whose upper-cased name occurs in the office's last
         ' address in D_RAJ_00, first within the office, then across the whole region.
         If readSpr.Item("Cou") = 1 Then
+            readSpr.Close()
             comSpr = New OleDb.OleDbCommand("SELECT C_KATOTTG FROM D_KATOTTG where CODE_STI=" & SelCity.C_sti & ";", dbSpr)
             readSpr = comSpr.ExecuteReader()
         Else
+            readSpr.Close()
             comSpr = New OleDb.OleDbCommand("SELECT count(C_KATOTTG) as Cou FROM D_KATOTTG where N_LEVEL>3 and CODE_STI=" & SelCity.C_sti & " AND INSTR((SELECT last(ADRESS) FROM D_RAJ_00 WHERE OZNBD=" & SelCity.C_sti & "),UCASE(NAME)) ;", dbSpr)
             readSpr = comSpr.ExecuteReader()
             readSpr.Read()
             If readSpr.Item("Cou") > 0 Then
+                readSpr.Close()
                 ' Ordered by C_CITY, so the lowest city code wins when several names match.
                 comSpr = New OleDb.OleDbCommand("SELECT C_KATOTTG FROM D_KATOTTG where N_LEVEL>3 and CODE_STI=" & SelCity.C_sti & " AND INSTR((SELECT last(ADRESS) FROM D_RAJ_00 WHERE OZNBD=" & SelCity.C_sti & "),UCASE(NAME)) Order By C_CITY;", dbSpr)
                 readSpr = comSpr.ExecuteReader()
             Else
+                readSpr.Close()
                 comSpr = New OleDb.OleDbCommand("SELECT C_KATOTTG FROM D_KATOTTG where N_LEVEL>3 and C_REGION=" & SelCity.C_reg & " AND INSTR((SELECT last(ADRESS) FROM D_RAJ_00 WHERE OZNBD=" & SelCity.C_sti & "),UCASE(NAME)) ;", dbSpr)
                 readSpr = comSpr.ExecuteReader()
             End If
@@ -712,10 +717,10 @@ L0:
         getMsg &= IO.File.Exists(Application.StartupPath & "\fop\" & fo & ".fo") & " " & fo & ".fo" & vbCrLf
         getMsg &= IO.File.Exists(dr & "\" & FileN & ".xml") & " " & dr & "\" & FileN & ".xml" & vbCrLf
         Try
-            ' When FileN contains an underscore, the XML deleted is named after the 7 characters
-            ' following the first underscore, e.g. "ab_CDEFGHIJ" removes "CDEFGHI.xml".
+            ' The XML deleted is the input passed to fonet, output\FileN.xml, with or without an
+            ' underscore in FileN.
             If InStr(FileN, "_") > 0 Then
-                System.IO.File.Delete(dr & "\" & Mid(FileN, InStr(FileN, "_") + 1, 7) & ".xml")
+                System.IO.File.Delete(dr & "\" & FileN & ".xml")
             Else
                 System.IO.File.Delete(dr & "\" & FileN & ".xml")
             End If
@@ -806,9 +811,13 @@ NoPdf:
         ' input files exist.
         Dim getMsg As String = "Процесс: " & l2.ToString & " " & cmdW & vbCrLf
         Dim fs As System.IO.FileInfo = New System.IO.FileInfo(cmdW)
-        getMsg &= IO.File.Exists(cmdW) & " Fonet.exe " & fs.LastWriteTime & " " & fs.Length & vbCrLf
+        getMsg &= IO.File.Exists(cmdW) & " Fonet.exe " & fs.LastWriteTime & " "
+        If fs.Exists Then getMsg &= fs.Length
+        getMsg &= vbCrLf
         fs = New System.IO.FileInfo(Application.StartupPath & "\fop\fonet.dll")
-        getMsg &= IO.File.Exists(Application.StartupPath & "\fop\fonet.dll") & " Fonet.dll " & fs.LastWriteTime & " " & fs.Length & vbCrLf
+        getMsg &= IO.File.Exists(Application.StartupPath & "\fop\fonet.dll") & " Fonet.dll " & fs.LastWriteTime & " "
+        If fs.Exists Then getMsg &= fs.Length
+        getMsg &= vbCrLf
         getMsg &= IO.File.Exists(Application.StartupPath & "\fop\" & fo & ".fo") & " " & fo & ".fo" & vbCrLf
         getMsg &= IO.File.Exists(dr & "\" & FileN & ".xml") & " " & dr & "\" & FileN & ".xml" & vbCrLf
         getMsg &= vbCrLf & stts
