@@ -2,9 +2,9 @@ Partial Public Class F0100214
     Inherits Form
 
     Private Sub FieldSave(Optional ByVal FromForm As Boolean = False)
-        Dim l As Integer, rs As Integer, gr As Integer, FlTǸ As Boolean
-        Dim NЗ As Integer, UDpd As String
-        gr = 0 : FlTǸ = False
+        Dim l As Integer, rs As Integer, gr As Integer, rowFilled As Boolean
+        Dim scanNo As Integer, ExtGUID As String
+        gr = 0 : rowFilled = False
         Dim ICm As New OleDb.OleDbCommand
         ICm.Connection = dbZvit
         ' Saving replaces the whole report: every row under the old key is deleted first, then all
@@ -13,23 +13,23 @@ Partial Public Class F0100214
         ICm.Parameters.AddWithValue("GUIDzv", GUIDzv)
         ICm.ExecuteNonQuery()
         ICm.Parameters.Clear()
-        UDpd = GUIDzv
+        ExtGUID = GUIDzv
         ' The new key keeps the first 18 characters of the old key and appends CN as two digits,
         ' so CN = 5 gives a key ending in "05".
         GUIDzv = Strings.Left(GUIDzv, 18) & CN.ToString("00")
         ' Scans numbered 01 to 10 are renamed from the old key to the new one. Each extension has
         ' its own Try, so a missing file does not stop the other renames.
-        For NЗ = 1 To 10
+        For scanNo = 1 To 10
             Try
-                IO.File.Move(Application.StartupPath & "\fop\scans\" & UDpd & NЗ.ToString("00") & ".pdf", Application.StartupPath & "\fop\scans\" & GUIDzv & NЗ.ToString("00") & ".pdf")
+                IO.File.Move(Application.StartupPath & "\fop\scans\" & ExtGUID & scanNo.ToString("00") & ".pdf", Application.StartupPath & "\fop\scans\" & GUIDzv & scanNo.ToString("00") & ".pdf")
             Catch ex As Exception
             End Try
             Try
-                IO.File.Move(Application.StartupPath & "\fop\scans\" & UDpd & NЗ.ToString("00") & ".jpg", Application.StartupPath & "\fop\scans\" & GUIDzv & NЗ.ToString("00") & ".jpg")
+                IO.File.Move(Application.StartupPath & "\fop\scans\" & ExtGUID & scanNo.ToString("00") & ".jpg", Application.StartupPath & "\fop\scans\" & GUIDzv & scanNo.ToString("00") & ".jpg")
             Catch ex As Exception
             End Try
             Try
-                IO.File.Move(Application.StartupPath & "\fop\scans\" & UDpd & NЗ.ToString("00") & ".png", Application.StartupPath & "\fop\scans\" & GUIDzv & NЗ.ToString("00") & ".png")
+                IO.File.Move(Application.StartupPath & "\fop\scans\" & ExtGUID & scanNo.ToString("00") & ".png", Application.StartupPath & "\fop\scans\" & GUIDzv & scanNo.ToString("00") & ".png")
             Catch ex As Exception
             End Try
         Next
@@ -79,7 +79,7 @@ Partial Public Class F0100214
                         AddValue(ICm, "")
                     Else
                         AddValue(ICm, Mid(Pole(gr * 3 + rs, l).Text, 1, 50))
-                        If Pole(gr * 3 + rs, l).Text <> "" Then FlTǸ = True
+                        If Pole(gr * 3 + rs, l).Text <> "" Then rowFilled = True
                     End If
                 Next
                 ' Column 2 can hold up to 200 characters. Characters 51 to 200 are split into
@@ -97,8 +97,8 @@ Partial Public Class F0100214
             AddValue(ICm, GUIDzv)
             ICm.CommandText = ICm.CommandText & ")"
             ' A row is written only if at least one of its seven-field entries is non-empty.
-            If FlTǸ Then ICm.ExecuteNonQuery()
-            FlTǸ = False
+            If rowFilled Then ICm.ExecuteNonQuery()
+            rowFilled = False
         Next
 
         ' Groups 25 to 41 become row types 109 to 125, with 30 fields each. A failure stops the
@@ -113,13 +113,13 @@ Partial Public Class F0100214
                         AddValue(ICm, "")
                     Else
                         AddValue(ICm, Mid(Pole(gr, rs).Text, 1, 50))
-                        If Pole(gr, rs).Text <> "" Then FlTǸ = True
+                        If Pole(gr, rs).Text <> "" Then rowFilled = True
                     End If
                 Next
                 AddValue(ICm, GUIDzv)
                 ICm.CommandText = ICm.CommandText & ")"
-                If FlTǸ Then ICm.ExecuteNonQuery()
-                FlTǸ = False
+                If rowFilled Then ICm.ExecuteNonQuery()
+                rowFilled = False
 
             Catch ex As Exception
                 Throw
