@@ -8,10 +8,6 @@ Partial Public Class F0100214
     ''' </summary>
     Function Errors(ByVal SNDRName As Integer) As String
         Dim ttx As String = "", k As Integer = SNDRName \ 100, kk As Integer = SNDRName Mod 100
-        Try
-            Dim tx As String = Pole(k, kk).Text
-        Catch x As Exception
-        End Try
 
         ' When TP = 3 this field is required and is shown yellow while empty.
         If TP = 3 AndAlso tHNUMU.TextLength = 0 Then
