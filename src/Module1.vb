@@ -719,11 +719,7 @@ L0:
         Try
             ' The XML deleted is the input passed to fonet, output\FileN.xml, with or without an
             ' underscore in FileN.
-            If InStr(FileN, "_") > 0 Then
-                System.IO.File.Delete(dr & "\" & FileN & ".xml")
-            Else
-                System.IO.File.Delete(dr & "\" & FileN & ".xml")
-            End If
+            System.IO.File.Delete(dr & "\" & FileN & ".xml")
             ' A missing working template after the run is reported as a template error. Otherwise
             ' the PDF, if it exists, is opened with its associated program.
             If System.IO.File.Exists(Application.StartupPath & "\fop\" & fo & ".fo") Then
