@@ -71,7 +71,7 @@ Partial Public Class F0100214
         ' Pole(gr*3+3), with seven fields each.
         For gr = 0 To 7
             ICm.Parameters.Clear()
-            ICm.CommandText = "INSERT INTO ZV VALUES (?," & CStr(gr + 101) & ""
+            ICm.CommandText = "INSERT INTO ZV VALUES (?," & gr + 101 & ""
             ICm.Parameters.AddWithValue("TN", TN)
             For rs = 1 To 3
                 For l = 1 To 7
@@ -106,7 +106,7 @@ Partial Public Class F0100214
         For gr = 25 To 41
             Try
                 ICm.Parameters.Clear()
-                ICm.CommandText = "INSERT INTO ZV VALUES (?," & CStr(gr + 84) & ""
+                ICm.CommandText = "INSERT INTO ZV VALUES (?," & gr + 84 & ""
                 ICm.Parameters.AddWithValue("TN", TN)
                 For rs = 1 To 30
                     If IsNothing(Pole(gr, rs)) = True Then
@@ -162,7 +162,7 @@ Partial Public Class F0100214
                 End If
             Next
             If fl_firma = True Then
-                firma = firma & CStr(FileN(0, 2).ToString().Chars(i))
+                firma = firma & FileN(0, 2).ToString().Chars(i)
             Else
                 firma = firma & "?"
             End If

@@ -613,7 +613,7 @@ L0:
             str = Replace(str, ".", ",")
         End If
 
-        Return CStr(FormatNumber(str, dc, TriState.UseDefault, TriState.UseDefault, TriState.False))
+        Return FormatNumber(str, dc, TriState.UseDefault, TriState.UseDefault, TriState.False)
 
     End Function
     ''' <summary>
@@ -642,7 +642,7 @@ L0:
     ''' </summary>
     Public Function to_nul(ByVal zn As String, Optional ByRef dc As Integer = 2, Optional ByRef noPrn As Boolean = True) As String
         If zn = "" Then zn = 0
-        Dim nulo As String = Replace(CStr(FormatNumber(CDec(zn), dc, TriState.UseDefault, TriState.UseDefault, TriState.False)), ",", ".")
+        Dim nulo As String = Replace(FormatNumber(CDec(zn), dc, TriState.UseDefault, TriState.UseDefault, TriState.False), ",", ".")
         ' With noPrn False, a value that rounds to zero becomes "[x]", which to_nil writes as
         ' xsi:nil. The comparison text is "0.00" for dc=2 and "0" for dc=0.
         If nulo = "0" & IIf(dc > 0, ".", "") & StrDup(dc, "0") And noPrn = False Then nulo = "[x]"
