@@ -55,7 +55,7 @@ Partial Public Class F0100213
     ''' Bound to Click, not CheckedChanged, so only a click fills or clears dates; setting Checked
     ''' in code does not.
     ''' </summary>
-    Private Sub ch2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ch02.Click
+    Private Sub ch02_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ch02.Click
         If sender.checked Then
             ' Full year of YR, 1 January to 31 December.
             Pole(30, 3).Text = DateSerial(YR, 1, 1)

@@ -226,7 +226,7 @@ Partial Public Class F0100214
         Pole(30, 10).Enabled = ch04.Checked
     End Sub
 
-    Private Sub ch2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ch02.Click
+    Private Sub ch02_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ch02.Click
         If sender.checked Then
             ' The period covers the whole year YR, from the first day to the last, and is written
             ' in the current culture's short date format.
