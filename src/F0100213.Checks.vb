@@ -88,27 +88,27 @@ Partial Public Class F0100213
     Function Errors(ByVal SNDRName As Integer) As String
         Errors = ""
         ' SNDRName encodes the row and column as row*100+column, so 4302 means Pole(43, 2).
-        Dim ABC As Integer = SNDRName \ 100, BCD As Integer = SNDRName Mod 100
-        Dim CurP As String = Pole(ABC, BCD).Text
+        Dim row As Integer = SNDRName \ 100, col As Integer = SNDRName Mod 100
+        Dim CurP As String = Pole(row, col).Text
         tsLblError.ForeColor = Color.Green
-        If ABC > 0 And ABC < 6 And BCD < 7 Then
-            Pole(ABC, BCD).BackColor = Color.White
-            Pole(ABC, BCD).ForeColor = Color.Black
-            If Len(Pole(ABC, 2).Text) > 0 Then
-                Select Case BCD
+        If row > 0 And row < 6 And col < 7 Then
+            Pole(row, col).BackColor = Color.White
+            Pole(row, col).ForeColor = Color.Black
+            If Len(Pole(row, 2).Text) > 0 Then
+                Select Case col
                     Case 2 '-----------КВЕД------------------
                         comZvit = New OleDb.OleDbCommand("SELECT * FROM d_kved where KOD=?;", dbSpr)
                         ' The reference table stores codes with a leading "_". When several rows
                         ' match, the last one is shown, cut to 66 characters.
-                        comZvit.Parameters.AddWithValue("@KOD", "_" & Pole(ABC, BCD).Text)
+                        comZvit.Parameters.AddWithValue("@KOD", "_" & Pole(row, col).Text)
                         readZvit = comZvit.ExecuteReader()
                         If Not readZvit.HasRows Then
-                            Pole(ABC, BCD).BackColor = Color.Yellow
+                            Pole(row, col).BackColor = Color.Yellow
                             tsLblError.ForeColor = Color.Red
-                            Errors = Pole(ABC, BCD).Text & " - КВЕД відсутній у довіднику!"
+                            Errors = Pole(row, col).Text & " - КВЕД відсутній у довіднику!"
                         Else
                             For Each rr As Data.Common.DbDataRecord In readZvit
-                                Errors = Pole(ABC, BCD).Text & " - " & _
+                                Errors = Pole(row, col).Text & " - " & _
                                 Strings.Left(rr("NU"), 66) & "..."
                             Next
                         End If
@@ -116,19 +116,19 @@ Partial Public Class F0100213
                 End Select
             End If
         End If
-        If ABC > 5 And ABC < 16 Then
-            Pole(ABC, BCD).BackColor = Color.White
-            Pole(ABC, BCD).ForeColor = Color.Black
-            If Len(Pole(ABC, 1).Text) > 0 Then
-                Select Case BCD
+        If row > 5 And row < 16 Then
+            Pole(row, col).BackColor = Color.White
+            Pole(row, col).ForeColor = Color.Black
+            If Len(Pole(row, 1).Text) > 0 Then
+                Select Case col
                     Case 1 '-------Дата внесення змін---------------
-                        If Not IsNumeric(Pole(ABC, BCD).Text) Then
-                            Pole(ABC, BCD).BackColor = Color.Yellow
+                        If Not IsNumeric(Pole(row, col).Text) Then
+                            Pole(row, col).BackColor = Color.Yellow
                             tsLblError.ForeColor = Color.Red
                         Else
                             ' The value must be a month number from 1 to 12.
-                            If num(Pole(ABC, BCD).Text, 2) > 12 Or num(Pole(ABC, BCD).Text, 2) < 1 Then
-                                Pole(ABC, BCD).BackColor = Color.Yellow
+                            If num(Pole(row, col).Text, 2) > 12 Or num(Pole(row, col).Text, 2) < 1 Then
+                                Pole(row, col).BackColor = Color.Yellow
                                 tsLblError.ForeColor = Color.Red
                             End If
                         End If
@@ -136,40 +136,40 @@ Partial Public Class F0100213
             End If
 
         End If
-        If ABC > 24 And ABC < 30 Then
+        If row > 24 And row < 30 Then
         End If
-        If ABC = 30 Then
+        If row = 30 Then
         End If
-        If ABC > 41 And ABC < 89 Then
-            If Pole(ABC, 1).Text <> "" Then
+        If row > 41 And row < 89 Then
+            If Pole(row, 1).Text <> "" Then
                 For i As Integer = 1 To 6
-                    Pole(ABC, i).BackColor = Color.Empty
+                    Pole(row, i).BackColor = Color.Empty
                 Next i
-                If Pole(ABC, 2).Text = "" Then Pole(ABC, 2).BackColor = Color.Yellow
-                If Pole(ABC, 3).Text = "" And Pole(ABC, 4).Text = "" Then
-                    Pole(ABC, 3).BackColor = Color.Yellow
-                    Pole(ABC, 4).BackColor = Color.Yellow
+                If Pole(row, 2).Text = "" Then Pole(row, 2).BackColor = Color.Yellow
+                If Pole(row, 3).Text = "" And Pole(row, 4).Text = "" Then
+                    Pole(row, 3).BackColor = Color.Yellow
+                    Pole(row, 4).BackColor = Color.Yellow
                 End If
-                If Pole(ABC, 5).Text = "" Then Pole(ABC, 5).BackColor = Color.Yellow
-                If Pole(ABC, 6).Text = "" Then Pole(ABC, 6).BackColor = Color.Yellow
+                If Pole(row, 5).Text = "" Then Pole(row, 5).BackColor = Color.Yellow
+                If Pole(row, 6).Text = "" Then Pole(row, 6).BackColor = Color.Yellow
             End If
             Try
                 ' The cadastral number needs ":" as its 11th character. Non-empty text shorter than
                 ' 11 characters throws inside Substring, and the field is flagged in the handler.
-                If Not (Pole(ABC, 1).Text.Substring(10, 1) = ":" AndAlso Pole(ABC, 1).Text.Substring(10, 1) = ":") _
-                OrElse Pole(ABC, 1).Text.Substring(10, 1) <> ":" Then
-                    Pole(ABC, 1).BackColor = Color.Yellow
+                If Not (Pole(row, 1).Text.Substring(10, 1) = ":" AndAlso Pole(row, 1).Text.Substring(10, 1) = ":") _
+                OrElse Pole(row, 1).Text.Substring(10, 1) <> ":" Then
+                    Pole(row, 1).BackColor = Color.Yellow
                     Errors = "Невірний формат кадастрового номера"
                 End If
             Catch ex As Exception
-                If Pole(ABC, 1).Text <> "" Then
-                    Pole(ABC, 1).BackColor = Color.Yellow
+                If Pole(row, 1).Text <> "" Then
+                    Pole(row, 1).BackColor = Color.Yellow
                     Errors = "Невірний формат кадастрового номера"
                 End If
             End Try
-            If BCD = 2 Then 'назва рідного міста
+            If col = 2 Then 'назва рідного міста
                 Try
-                    tCity = SelCity(ECity.C_KATOTTG, Pole(ABC, 2).Text)
+                    tCity = SelCity(ECity.C_KATOTTG, Pole(row, 2).Text)
                     Errors = tCity.T_Name
                 Catch ex As Exception
                     Errors = "КАТОТТГ не знайдено в довіднику"
@@ -178,7 +178,7 @@ Partial Public Class F0100213
         End If
         ' Field 2613 is rechecked only for its colouring, and its message is discarded. The guard
         ' stops the call from recursing into itself.
-        If ABC * 100 + BCD <> 26 * 100 + 13 Then
+        If row * 100 + col <> 26 * 100 + 13 Then
             Dim lblColor As Color = tsLblError.ForeColor
             Errors(26 * 100 + 13)
             tsLblError.ForeColor = lblColor
@@ -186,7 +186,7 @@ Partial Public Class F0100213
 
         ' With no error found, the field's Tag is shown as its hint.
         If Errors = "" Then
-            Errors = Pole(ABC, BCD).Tag
+            Errors = Pole(row, col).Tag
         End If
     End Function
     Private Function check60let(Optional ByVal msg As Boolean = True) As Boolean
