@@ -59,7 +59,6 @@ Partial Public Class F0100213
         FileN(6, 0) = (TP <> 4 AndAlso Pole(89, 1).Text <> "") : FileN(6, 1) = "601" : FileN(6, 2) = _
           Inf(1) & TN.ToString.PadLeft(10, "0"c) & "F13" & FileN(6, 1) _
         & "02" & nST & CN.ToString.PadLeft(9, "0"c) & nType & nMonth.ToString("00") & YR & Inf(1)
-        Dim c As Integer
         Dim nDoc As Integer = 0
         ffNames = ffNames & IIf(ffNames <> "", vbCrLf, "") & FileN(0, 2) & ".xml"
         If FileN(0, 0) Then
@@ -294,7 +293,6 @@ Partial Public Class F0100213
             sw.Close()
         End If
         If FileN(2, 0) Then
-            c = c + 1
             ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(2, 2) + ".xml"
             Dim sw As New System.IO.StreamWriter(S & "\" & FileN(2, 2) & ".xml", False, System.Text.Encoding.GetEncoding(1251))
             sw.WriteLine("<?xml version=""1.0"" encoding=""windows-1251""?>")
@@ -359,7 +357,6 @@ Partial Public Class F0100213
             sw.Close()
         End If
         If FileN(4, 0) Then
-            c = c + 1
             ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(4, 2) + ".xml"
             Dim sw As New System.IO.StreamWriter(S & "\" & FileN(4, 2) & ".xml", False, System.Text.Encoding.GetEncoding(1251))
             sw.WriteLine("<?xml version=""1.0"" encoding=""windows-1251""?>")
@@ -491,7 +488,6 @@ Partial Public Class F0100213
             sw.Close()
         End If
         If FileN(5, 0) Then
-            c = c + 1
             ffNames = ffNames + IIf(ffNames <> "", vbCrLf, "") + FileN(5, 2) + ".xml"
             Dim sw As New System.IO.StreamWriter(S & "\" & FileN(5, 2) & ".xml", False, System.Text.Encoding.GetEncoding(1251))
             sw.WriteLine("<?xml version=""1.0"" encoding=""windows-1251""?>")
@@ -583,9 +579,9 @@ Partial Public Class F0100213
             Next
             For k = 89 To 98
                 If Pole(k, 4).Text <> "" Then
-                    ' Both counters advance before the Try. A scan whose PDF cannot be read still
+                    ' The number advances before the Try. A scan whose PDF cannot be read still
                     ' uses up its number, and the scans after it keep their places.
-                    c = c + 1 : nDoc = nDoc + 1
+                    nDoc = nDoc + 1
                     ' Any failure here, such as a missing PDF, is swallowed and that scan is
                     ' skipped. The rest of the package is still written.
                     Try

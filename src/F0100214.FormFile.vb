@@ -54,7 +54,6 @@ Partial Public Class F0100214
         FileN(6, 0) = (TP <> 4 AndAlso Pole(989, 1).Text <> "") : FileN(6, 1) = "601" : FileN(6, 2) = _
           Inf(1) & TN.ToString.PadLeft(10, "0"c) & "F13" & FileN(6, 1) _
         & "02" & nST & CN.ToString.PadLeft(9, "0"c) & nType & nMonth.ToString("00") & YR & Inf(1)
-        Dim c As Integer
         Dim nDoc As Integer = 0
         ffNames = ffNames & IIf(ffNames <> "", vbCrLf, "") & FileN(0, 2) & ".xml"
         If FileN(0, 0) Then
@@ -258,7 +257,6 @@ Partial Public Class F0100214
             EndFile(sw, False)
         End If
         If FileN(2, 0) Then
-            c = c + 1
             Dim sw As StreamWriter = NewAnnex(S, 2, nST, nMonth, nType)
 
             ' Columns 1 to 9 of row 24 go to R011G5 to R019G5, and only when filled. Column 10 is
@@ -280,7 +278,6 @@ Partial Public Class F0100214
             EndFile(sw, False)
         End If
         If FileN(4, 0) Then
-            c = c + 1
             Dim sw As StreamWriter = NewAnnex(S, 4, nST, nMonth, nType)
             ' There are two tables: k = 1 uses field rows 33 to 36 and k = 2 uses rows 37 to 40.
             ' For example, k = 2 with i = 1 reads row 37.
@@ -374,7 +371,6 @@ Partial Public Class F0100214
         If FileN(5, 0) Then
             ' MPZ holds the land rows 42 to MaxRow as rows 1 to MaxRow - 41.
             FillMPZ()
-            c = c + 1
             Dim sw As StreamWriter = NewAnnex(S, 5, nST, nMonth, nType)
             Dim idat(12) As Decimal
             ' MPZ is read for its rows and columns 2 to 14, and column 12 is never written. A
@@ -426,9 +422,9 @@ Partial Public Class F0100214
             Next
             For k = 989 To 998
                 If Pole(k, 4).Text <> "" Then
-                    ' Both counters advance before the Try. A scan whose PDF cannot be read still
+                    ' The number advances before the Try. A scan whose PDF cannot be read still
                     ' uses up its number, and the scans after it keep their places.
-                    c = c + 1 : nDoc = nDoc + 1
+                    nDoc = nDoc + 1
                     ' Any failure here, such as a missing PDF, is swallowed and that scan is
                     ' skipped. The rest of the package is still written.
                     Try
