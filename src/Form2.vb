@@ -45,7 +45,7 @@ Public Class Form2
                 Dim rdr As OleDbDataReader
                 rdr = comand2.ExecuteReader()
                 Try
-                    If rdr.HasRows Then rdr.Read() : TextBox0.Text = UCase(rdr("NAME")) : rdr.Close()
+                    If rdr.HasRows Then rdr.Read() : TextBox0.Text = UCase(rdr("NAME"))
                 Finally
                     rdr.Close()
                 End Try
@@ -57,7 +57,7 @@ Public Class Form2
                 Dim rdr As OleDbDataReader
                 rdr = comand.ExecuteReader()
                 Try
-                    If rdr.HasRows Then rdr.Read() : TextBox2.Text = UCase(rdr("NAME_STI_F")) : rdr.Close() Else TextBox2.Text = "ДПІ не знайдено в довіднику"
+                    If rdr.HasRows Then rdr.Read() : TextBox2.Text = UCase(rdr("NAME_STI_F")) Else TextBox2.Text = "ДПІ не знайдено в довіднику"
                 Finally
                     rdr.Close()
                 End Try
