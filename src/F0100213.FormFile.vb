@@ -579,11 +579,9 @@ Partial Public Class F0100213
             Next
             For k = 89 To 98
                 If Pole(k, 4).Text <> "" Then
-                    ' The number advances before the Try. A scan whose PDF cannot be read still
-                    ' uses up its number, and the scans after it keep their places.
                     nDoc = nDoc + 1
-                    ' Any failure here, such as a missing PDF, is swallowed and that scan is
-                    ' skipped. The rest of the package is still written.
+                    ' Any failure here, such as a missing PDF, is shown and ends the run before
+                    ' the files are reported as made.
                     Try
                         ' Field row k (89 to 98) maps to scan file number k - 88, padded to two
                         ' digits. Row 89 reads the file ending 01.pdf and row 98 the one ending
@@ -639,7 +637,8 @@ Partial Public Class F0100213
                         sw.WriteLine("</DECLAR>")
                         sw.Close()
                     Catch ex As Exception
-
+                        MsgBox(ex.Message)
+                        Exit Sub
                     End Try
                 End If
             Next

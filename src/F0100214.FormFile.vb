@@ -422,11 +422,9 @@ Partial Public Class F0100214
             Next
             For k = 989 To 998
                 If Pole(k, 4).Text <> "" Then
-                    ' The number advances before the Try. A scan whose PDF cannot be read still
-                    ' uses up its number, and the scans after it keep their places.
                     nDoc = nDoc + 1
-                    ' Any failure here, such as a missing PDF, is swallowed and that scan is
-                    ' skipped. The rest of the package is still written.
+                    ' Any failure here, such as a missing PDF, is shown and ends the run before
+                    ' the files are reported as made.
                     Try
                         ' Field row k (989 to 998) maps to scan file number k - 988, padded to two
                         ' digits, as btnSel_Click stores it.
@@ -453,7 +451,8 @@ Partial Public Class F0100214
                         sw.WriteLine(to_nil("R01G1B", pdfBase64))
                         EndFile(sw, True)
                     Catch ex As Exception
-
+                        MsgBox(ex.Message)
+                        Exit Sub
                     End Try
                 End If
             Next

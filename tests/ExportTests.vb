@@ -116,6 +116,12 @@ Public Class ExportTests
                     guid = GUIDzv
                     Assert.True(IO.File.Exists(IO.Path.Combine(Dir, "fop", "scans", guid & "01.pdf")))
                     f.Button2.PerformClick()
+                    ' A scan whose PDF is gone is reported, and the export is not shown as done.
+                    IO.File.Move(IO.Path.Combine(Dir, "fop", "scans", guid & "01.pdf"), scan & ".gone")
+                    Dim seenBefore As Integer = Seen.Count
+                    f.Button2.PerformClick()
+                    IO.File.Move(scan & ".gone", IO.Path.Combine(Dir, "fop", "scans", guid & "01.pdf"))
+                    Assert.StartsWith("MessageBoxForm", Seen.Skip(seenBefore).Single())
                 Finally
                     CloseWithDialog(f)
                 End Try
